@@ -1,0 +1,5 @@
+Partial Public Class frm_cbc_cargo
+    Inherits System.Windows.Forms.Form
+
+
+End Class
