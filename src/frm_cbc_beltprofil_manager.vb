@@ -6,7 +6,7 @@ Partial Public Class frm_cbc_beltprofil_manager
     ''' loads the profile data with the form marked unchanged.
     ''' </summary>
     Private Sub frm_cbc_beltprofil_manager_Load(ByVal sender As System.Object, _
-                                                ByVal e As System.EventArgs)
+                                                ByVal e As System.EventArgs) Handles MyBase.Load
         ' Index 1 only enables the override; index 0 holds the AutoScaleMode value to apply.
         If (iASM_Other(1) = 1) Then _
             Me.AutoScaleMode = iASM_Other(0)
@@ -87,7 +87,7 @@ Partial Public Class frm_cbc_beltprofil_manager
     End Sub
 
     Private Sub frm_cbc_beltprofil_manager_KeyDown(ByVal sender As Object, _
-                                                   ByVal e As System.Windows.Forms.KeyEventArgs)
+                                                   ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         If e.KeyCode = Keys.F1 Then
         End If

@@ -1,7 +1,7 @@
 Partial Public Class frm_cbc_cargo
     Inherits System.Windows.Forms.Form
 
-    Private Sub frm_cbc_cargo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frm_cbc_cargo_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The stored scale mode in element 0 is applied only when element 1 equals 1. Otherwise
         ' the form keeps its designer AutoScaleMode.
@@ -71,7 +71,7 @@ Partial Public Class frm_cbc_cargo
 
     End Sub
 
-    Private Sub frm_cbc_cargo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frm_cbc_cargo_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.KeyCode = Keys.F1 Then
         End If
 
