@@ -466,12 +466,9 @@ Partial Public Class frm_cbc_main
 
                 ' The label, value and unit cells of a marked row each get the shared bold style.
                 If mdl_cbc_dim.sCBC_Main_ResultField(z, 3) = "###" Then
-                    .Item("Designation", .RowCount - 1).Selected = True
-                    .CurrentCell.Style = Style_bold
-                    .Item("Result", .RowCount - 1).Selected = True
-                    .CurrentCell.Style = Style_bold
-                    .Item("Unit", .RowCount - 1).Selected = True
-                    .CurrentCell.Style = Style_bold
+                    .Item("Designation", .RowCount - 1).Style = Style_bold
+                    .Item("Result", .RowCount - 1).Style = Style_bold
+                    .Item("Unit", .RowCount - 1).Style = Style_bold
                 End If
             Next z 'Rows
 

@@ -1,0 +1,30 @@
+Imports System.Reflection
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Test helpers: a fresh user profile for the program's per-user folders, the program's shipped
+''' folders beside the test host (Application.StartupPath, where the program looks for them), and
+''' calls of the forms' private handlers.
+''' </summary>
+Module TestEnv
+
+    Public Function NewProfile() As String
+        Dim sDir As String = Path.Combine(Path.GetTempPath(), "cbc_test_" & Guid.NewGuid.ToString("N"))
+        sAppDataFolder = sDir & "/cbc" : sUserDataFolder = sDir & "/cbc/data"
+        For Each sFolder As String In {"ini", "data", "lang", "gfx", "docs"}
+            FileIO.FileSystem.CopyDirectory(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, sFolder), Path.Combine(Application.StartupPath, sFolder), True)
+        Next
+        mdl_cbc_io.CopyFolder(Application.StartupPath & "\ini", sAppDataFolder, False, True)
+        Return sDir
+    End Function
+
+    Public Function Invoke(ByVal oTarget As Object, ByVal sMethod As String, ByVal ParamArray oArgs() As Object) As Object
+        Return oTarget.GetType.GetMethod(sMethod, BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic).Invoke(oTarget, oArgs)
+    End Function
+
+    Public Sub Click(ByVal oForm As Object, ByVal sHandler As String)
+        Invoke(oForm, sHandler, Nothing, EventArgs.Empty)
+    End Sub
+
+End Module
