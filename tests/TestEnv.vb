@@ -15,8 +15,15 @@ Module TestEnv
         For Each sFolder As String In {"ini", "data", "lang", "gfx", "docs"}
             FileIO.FileSystem.CopyDirectory(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, sFolder), Path.Combine(Application.StartupPath, sFolder), True)
         Next
-        mdl_cbc_io.CopyFolder(Application.StartupPath & "\ini", sAppDataFolder, False, True)
+        Directory.CreateDirectory(sDir)
         Return sDir
+    End Function
+
+    ''' <summary>The main form's Load as the program runs it (the intro closes itself after 4 s).</summary>
+    Public Function Start() As frm_cbc_main
+        Dim frm As frm_cbc_main = Global.telrato.My.MyProject.Forms.frm_cbc_main
+        frm.Show()
+        Return frm
     End Function
 
     Public Function Invoke(ByVal oTarget As Object, ByVal sMethod As String, ByVal ParamArray oArgs() As Object) As Object
