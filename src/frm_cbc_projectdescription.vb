@@ -45,7 +45,7 @@ Public Class frm_cbc_projectdescription
         sPDescr(3) = TextBox3.Text
         sPDescr(4) = TextBox4.Text
         sOutput = Replace(TextBox5.Text, Chr(10), "")
-        sOutput = Replace(TextBox5.Text, Chr(13), " | ")
+        sOutput = Replace(sOutput, Chr(13), " | ")
         sPDescr(5) = Trim(sOutput)
         '
         bProjectChanged_Save = True
