@@ -23,6 +23,9 @@ Public Class frm_cbc_bulkmat
 
         Language_Set()
 
+        ' Mono scales the controls after the first Resize: lay them out again for the scaled size.
+        frm_cbc_bulkmat_Resize(Me, e)
+
     End Sub
 
     Private Sub frm_cbc_bulkmat_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
@@ -459,7 +462,7 @@ Public Class frm_cbc_bulkmat
 
     Private Sub DGV_BM_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGV_BM.SelectionChanged
 
-        If bFillMode = True Then
+        If bFillMode = True Or DGV_BM.CurrentRow Is Nothing Then
             Exit Sub
         End If
 

@@ -408,7 +408,7 @@ Partial Public Class frm_cbc_design
 
         ' SelectionChanged also fires while the grid is being cleared and refilled. The flag keeps
         ' those passes from changing the selected index.
-        If bFillMode = True Then Exit Sub
+        If bFillMode = True Or DGV_Scrapers.CurrentRow Is Nothing Then Exit Sub
         If DGV_Scrapers.Rows(DGV_Scrapers.CurrentRow.Index).Cells("ID").Value = Nothing Then Exit Sub
 
         Dim Str_ID As String = ""

@@ -296,7 +296,7 @@ Partial Public Class frm_cbc_main
 
             Case 3  'doppeltes Boot
                 ' Offset 45 plus iDesign_ST_Mode selects the label of this row.
-                sExport(iExportCount, 0) = sLX_Design(45 + iDesign_ST_Mode)
+                sExport(iExportCount, 0) = sLX_Design(45 + iCBC_Design_ST_Mode)
 
                 sExport(iExportCount, 1) = ""
                 sExport(iExportCount, 2) = ""

@@ -312,7 +312,7 @@ Public Class frm_cbc_scraper_editor
         sScraper_Editor_Data_Temp(9) = dScraper_Editor_FU_S_G.ToString()
         sScraper_Editor_Data_Temp(10) = (ComboBox_Usage.SelectedIndex + 1).ToString()
         Dim sTemp As String = Replace(TextBox_Bem.Text, vbLf, "")
-        sTemp = Replace(TextBox_Bem.Text, vbCr, " | ")
+        sTemp = Replace(sTemp, vbCr, " | ")
         sScraper_Editor_Data_Temp(11) = Trim(sTemp)
 
         sScraper_Editor_Data_Temp(12) = iScraper_Editor_LengthLink.ToString
