@@ -151,8 +151,8 @@ Public Partial Class frm_cbc_print
             ' Controls(1) is taken to be the preview toolbar, and its first item is hidden.
             ' Printing from the preview would reuse counters that are already at the last page and
             ' row.
-            Dim ts As ToolStrip = .Controls(1)
-            ts.Items(0).Visible = False
+            Dim ts As ToolStrip = TryCast(.Controls(1), ToolStrip)
+            If ts IsNot Nothing Then ts.Items(0).Visible = False Else CType(.Controls(0), ToolBar).Buttons(0).Visible = False
             ts = Nothing
             .Document = PrintDocument1
             If .ShowDialog = DialogResult.OK Then
@@ -232,7 +232,7 @@ Public Partial Class frm_cbc_print
         e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
         e.Graphics.TextRenderingHint = TextRenderingHint.AntiAlias
 
-        Using mdf As Graphics = e.Graphics
+        Dim mdf As Graphics = e.Graphics
             iY0 = -60           'Linien vertikal nach unten schieben
             ' The footer rule sits 3 units below the bottom margin, since -40 + 43 = 3. The three
             ' text lines follow at +7, +19 and +31.
@@ -329,7 +329,6 @@ Public Partial Class frm_cbc_print
             Else
                 e.HasMorePages = False
             End If
-        End Using
     End Sub
     Public Sub ModString(ByVal e As System.Drawing.Printing.PrintPageEventArgs, _
                       ByVal g As System.Drawing.Graphics, _
