@@ -168,6 +168,8 @@ Public Partial Class frm_cbc_print
         Init_ZH()
         iSeite = 1
         iPrintResultCounter = 0
+        ' Mono's preview leaves its PreviewPrintController on the document, which prints nothing.
+        PrintDocument1.PrintController = New StandardPrintController
         With PrintDialog1
             .AllowSomePages = False
             .AllowPrintToFile = False
@@ -231,12 +233,16 @@ Public Partial Class frm_cbc_print
 
         e.Graphics.SmoothingMode = SmoothingMode.AntiAlias
         e.Graphics.TextRenderingHint = TextRenderingHint.AntiAlias
+        ' Mono prints every page on one Graphics, so the text scale set below is undone first.
+        e.Graphics.ResetTransform()
 
         Dim mdf As Graphics = e.Graphics
             iY0 = -60           'Linien vertikal nach unten schieben
             ' The footer rule sits 3 units below the bottom margin, since -40 + 43 = 3. The three
             ' text lines follow at +7, +19 and +31.
             mdf.DrawLine(Pens.Black, e.MarginBounds.Left + iTab(1), e.MarginBounds.Top + e.MarginBounds.Height - 40 + iBoden, e.MarginBounds.Width + e.MarginBounds.Left + xRight, e.MarginBounds.Top + e.MarginBounds.Height - 40 + iBoden)
+            ' Mono's printer Graphics draws text in 1/72 inch, lines (and the preview) in 1/100 inch.
+            If Type.GetType("Mono.Runtime") IsNot Nothing And Not PrintDocument1.PrintController.IsPreview Then mdf.Transform = New Matrix(0.72, 0, 0, 0.72, 0, 0)
             Using FntA As New Font("Arial", 6, FontStyle.Regular) 'Print Format mit Überschriften
                 Ausgabetext = sLX_Print_Project(3) & Application.ProductVersion
                 mdf.DrawString(Ausgabetext, FntA, Brushes.Black, e.MarginBounds.Left + 5, e.MarginBounds.Top + e.MarginBounds.Height - 36 + iBoden)
