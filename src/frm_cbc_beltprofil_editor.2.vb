@@ -73,7 +73,7 @@ Partial Public Class frm_cbc_beltprofil_editor
                         sBP_Editor_Data_Temp(3) = 1      '0=keine / 1=vorhanden
                 End Select
                 ' Leerschreiben sBP_Editor_Data_Temp():
-                For j = 1 To 45
+                For j = 4 To 45
                     Select Case j
                         ' The listed fields start as "-" and all others as "0".
                         Case 4, 5, 6, 7, 8, 11, 12, 13, 14, 16, 32, 33, 34, 35, 42, 43, 44, 45

@@ -582,7 +582,7 @@ Public Class frm_cbc_bulkmat_editor
                 sBulkMatData_BulkMatTemp(10) = "-" 'Schurrendesign
                 sBulkMatData_BulkMatTemp(11) = "-" 'Schurrenbeschichtung
                 sTMP_STR = Replace(TextBox_Bem.Text, vbLf, "") 'Bemerkungen/Sonstiges (max. 500 Zeichen)
-                sTMP_STR = Replace(TextBox_Bem.Text, vbCr, " | ") 'Bemerkungen/Sonstiges (max. 500 Zeichen)
+                sTMP_STR = Replace(sTMP_STR, vbCr, " | ") 'Bemerkungen/Sonstiges (max. 500 Zeichen)
                 sBulkMatData_BulkMatTemp(12) = Trim(sTMP_STR)
 
                 ' Empty remarks are stored as "-", the same placeholder a new record starts with.
