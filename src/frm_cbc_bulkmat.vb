@@ -459,7 +459,7 @@ Public Class frm_cbc_bulkmat
 
     Private Sub DGV_BM_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGV_BM.SelectionChanged
 
-        If bFillMode = True Then
+        If bFillMode = True Or DGV_BM.CurrentRow Is Nothing Then
             Exit Sub
         End If
 
