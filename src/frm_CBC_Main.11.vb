@@ -543,9 +543,9 @@ Partial Public Class frm_cbc_main
         '----------------------------------------------------------------------------------------------------------------------------------------------------
 
         If bCBC_Rollers_Visited Then
-            ' The rollers checks run only while bRollers_AT_ST is False. They use the same 90 to
+            ' The rollers checks run only while bCBC_Rollers_AT_ST is False. They use the same 90 to
             ' 270 range and the same columns 12 and 13 as the drive checks.
-            If Not bRollers_AT_ST Then
+            If Not bCBC_Rollers_AT_ST Then
                 If dCBC_Rollers_BetaST < 90 Then
                     ' Trommelumschlingung kleiner als zulässig
                     iMain_Advice_Count += 1
@@ -606,7 +606,6 @@ Partial Public Class frm_cbc_main
             ' Insert calls below defines the final layout.
             .RowCount = 0
             .ColumnCount = 0
-            .Refresh()
             .RowTemplate.Height = 20                ' Zielhöhe ist 20
             .GridColor = Color.Black
 

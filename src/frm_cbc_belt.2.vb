@@ -113,7 +113,7 @@ Partial Public Class frm_cbc_belt
             sBelt_BeltData(iCol) = sCBC_BeltData(iCol)
             ' For a String, = Nothing is also true for "", so an empty column matches as well.
             If sBelt_BeltData(iCol) = Nothing Then
-                sCBC_BeltData(0) = "-"
+                sBelt_BeltData(iCol) = "-"
             End If
         Next
 

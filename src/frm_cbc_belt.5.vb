@@ -48,16 +48,15 @@ Partial Public Class frm_cbc_belt
         dBelt_mTP = 0
 
 
-        ' Rows run from 1 to iBelt_TP_Anz. The length columns are written to row iBelt_TP_Index,
-        ' but the mass is summed from row i.
+        ' Rows run from 1 to iBelt_TP_Anz; each row gets its length columns and adds its mass.
         For i = 1 To iBelt_TP_Anz
 
             'len each
-            sBelt_TransProf(iBelt_TP_Index, 32) = (dBelt_BeltLength / Val(Replace(sBelt_TransProf(iBelt_TP_Index, 31), ",", "."))).ToString
+            sBelt_TransProf(i, 32) = (dBelt_BeltLength / Val(Replace(sBelt_TransProf(i, 31), ",", "."))).ToString
 
             ' Column 33 is (length - col31 * col8) / col31. Example: length 10000, col31 20 and
             ' col8 100 give (10000 - 2000) / 20 = 400.
-            sBelt_TransProf(iBelt_TP_Index, 33) = ((dBelt_BeltLength - Val(Replace(sBelt_TransProf(iBelt_TP_Index, 31), ",", ".")) * Val(Replace(sBelt_TransProf(iBelt_TP_Index, 8), ",", "."))) / Val(Replace(sBelt_TransProf(iBelt_TP_Index, 31), ",", "."))).ToString
+            sBelt_TransProf(i, 33) = ((dBelt_BeltLength - Val(Replace(sBelt_TransProf(i, 31), ",", ".")) * Val(Replace(sBelt_TransProf(i, 8), ",", "."))) / Val(Replace(sBelt_TransProf(i, 31), ",", "."))).ToString
 
             'mtp
             dTemp = Val(Replace(sBelt_TransProf(i, 40), ",", "."))

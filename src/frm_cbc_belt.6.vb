@@ -19,7 +19,6 @@ Partial Public Class frm_cbc_belt
             ' an empty grid.
             .RowCount = 0
             .ColumnCount = 0
-            .Refresh()
 
             ' Must be set before the rows are added, because it only applies to rows created
             ' afterwards.

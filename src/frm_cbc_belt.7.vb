@@ -3,7 +3,7 @@ Partial Public Class frm_cbc_belt
 
     Private Sub DGV_TransProf_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGV_TransProf.SelectionChanged
         ' Selection events raised while the grid is being filled are ignored.
-        If bFillMode = True Then
+        If bFillMode = True Or DGV_TransProf.CurrentRow Is Nothing Then
             Exit Sub
         End If
 

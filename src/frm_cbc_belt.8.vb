@@ -27,7 +27,6 @@ Partial Public Class frm_cbc_belt
             ' second set of columns. Setting ColumnCount to 0 also drops any rows that are left.
             .RowCount = 0
             .ColumnCount = 0
-            .Refresh()
             ' RowTemplate only shapes rows created afterwards, so the height must be set before
             ' the row loop runs.
             .RowTemplate.Height = 20

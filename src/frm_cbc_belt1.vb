@@ -15,7 +15,7 @@ Partial Public Class frm_cbc_belt
 
         ' Refilling the grid fires SelectionChanged. Skipping here stops a half-filled grid from
         ' setting the index.
-        If bFillMode = True Then Exit Sub
+        If bFillMode = True Or DGV_LongProf.CurrentRow Is Nothing Then Exit Sub
 
         ' An empty ID exits before the reset, so the previous index is kept.
         If DGV_LongProf.Rows(DGV_LongProf.CurrentRow.Index).Cells("ID").Value = Nothing Then Exit Sub

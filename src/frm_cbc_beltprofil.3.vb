@@ -28,7 +28,6 @@ Partial Class frm_cbc_beltprofil
             ' all columns can be added again by name without clashes.
             .RowCount = 0
             .ColumnCount = 0
-            .Refresh()
 
             ' RowTemplate only affects rows added afterwards, so this has to come before the rows
             ' are filled.

@@ -130,7 +130,7 @@ Partial Public Class frm_cbc_beltprofil
     Private Sub DGV_BeltProfiles_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DGV_BeltProfiles.SelectionChanged
         ' Selection events raised while the grid is being filled are ignored, so
         ' iBeltProfiles_Index is not moved by the refill.
-        If bFillMode = True Then Exit Sub
+        If bFillMode = True Or DGV_BeltProfiles.CurrentRow Is Nothing Then Exit Sub
         ' Rows without an ID leave the current index unchanged.
         If DGV_BeltProfiles.Rows(DGV_BeltProfiles.CurrentRow.Index).Cells("ID").Value = Nothing Then Exit Sub
         Dim sIDentnr As String = ""

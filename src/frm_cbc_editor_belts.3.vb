@@ -30,7 +30,6 @@ Partial Public Class frm_cbc_editor_belts
             ' it, the Columns.Add calls below would throw on the duplicate names.
             .RowCount = 0
             .ColumnCount = 0
-            .Refresh()
             ' RowTemplate applies only to rows added after it, so it must be set before the
             ' Rows.Add loop.
             .RowTemplate.Height = 20

@@ -238,7 +238,7 @@ Partial Public Class frm_cbc_editor_belts
     Private Sub DGV_Belts_SelectionChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) _
                                            Handles DGV_Belts.SelectionChanged
 
-        If bFillMode = True Then Exit Sub
+        If bFillMode = True Or DGV_Belts.CurrentRow Is Nothing Then Exit Sub
 
         ' Filling the grid raises SelectionChanged for every row, and bFillMode skips those events
         ' so iBelts_Index is not overwritten halfway through a refill. Rows without an ID, such as

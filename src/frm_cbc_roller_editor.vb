@@ -297,7 +297,7 @@ InputError:
         sRollers_Editor_Data_Temp(13) = dRollers_Editor_RPM_max.ToString
 
         Dim s As String = Replace(TextBox_Bem.Text, vbLf, "")
-        s = Replace(TextBox_Bem.Text, vbCr, " | ")              ' TrennZeichen: " | "
+        s = Replace(s, vbCr, " | ")              ' TrennZeichen: " | "
         sRollers_Editor_Data_Temp(14) = Trim(s)
 
         ' Position, maker, name and remarks are stored as "-" when empty, matching the defaults of

@@ -545,7 +545,6 @@ End_Script:
             .RowCount = 0
             .ColumnCount = 0
 
-            .Refresh()
 
             'ID wird als RowID benannt
             .RowTemplate.Height = 20
@@ -822,7 +821,7 @@ End_Script:
 
     Private Sub DGV_Rollers_SelectionChanged(sender As Object, e As EventArgs) Handles DGV_Rollers.SelectionChanged
 
-        If bFillMode = True Then
+        If bFillMode = True Or DGV_Rollers.CurrentRow Is Nothing Then
             Exit Sub
         End If
 
