@@ -4,6 +4,7 @@ Public Class BuildTests
     <Fact>
     Public Sub Project_saved_by_CBC_Save_is_restored_by_CBC_Load()
         Dim sDir As String = NewProfile()
+        Ini_Load(Application.StartupPath & "\ini\TelraTo4\cbc.ini")
         Dim frm As New frm_cbc_main
         sPDescr(0) = "Band 7" : iCBC_CargoTyp = 2 : bCBC_Cargo_Visited = True
         sCBC_FileNameFull = sDir & "/p1.cbc"

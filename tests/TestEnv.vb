@@ -9,7 +9,28 @@ Imports System.Reflection
 ''' </summary>
 Module TestEnv
 
+    ' The program's shared state (the fields of its modules) as a new process has it: each test
+    ' begins from there, as each run of the program does.
+    Private ReadOnly oFresh As Dictionary(Of FieldInfo, Object) = Snapshot()
+
+    Private Function Snapshot() As Dictionary(Of FieldInfo, Object)
+        Dim oFields As New Dictionary(Of FieldInfo, Object)
+        For Each oType As Type In {GetType(mdl_cbc_dim), GetType(Module1), GetType(mdl_cbc_io)}
+            For Each oField As FieldInfo In oType.GetFields(BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic)
+                If Not oField.IsLiteral And Not oField.IsInitOnly Then oFields(oField) = Copy(oField.GetValue(Nothing))
+            Next
+        Next
+        Return oFields
+    End Function
+
+    Private Function Copy(ByVal oValue As Object) As Object
+        Return If(TypeOf oValue Is Array, DirectCast(oValue, Array).Clone(), oValue)
+    End Function
+
     Public Function NewProfile() As String
+        For Each oField As KeyValuePair(Of FieldInfo, Object) In oFresh
+            oField.Key.SetValue(Nothing, Copy(oField.Value))
+        Next
         Dim sDir As String = Path.Combine(Path.GetTempPath(), "cbc_test_" & Guid.NewGuid.ToString("N"))
         sAppDataFolder = sDir & "/cbc" : sUserDataFolder = sDir & "/cbc/data"
         For Each sFolder As String In {"ini", "data", "lang", "gfx", "docs"}
@@ -21,6 +42,7 @@ Module TestEnv
 
     ''' <summary>The main form's Load as the program runs it (the intro closes itself after 4 s).</summary>
     Public Function Start() As frm_cbc_main
+        Global.telrato.My.MyProject.Forms.frm_cbc_main = Nothing
         Dim frm As frm_cbc_main = Global.telrato.My.MyProject.Forms.frm_cbc_main
         frm.Show()
         Return frm
