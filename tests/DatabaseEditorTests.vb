@@ -3,18 +3,7 @@
 ''' (views, flags saved at once, filters, search, select mode) and the trial rules.
 ''' </summary>
 Public Class DatabaseEditorTests
-    Implements IClassFixture(Of DatabaseEditorTests.Started)
-
-    ''' <summary>One start of the program with a fresh profile for the tests of this class.</summary>
-    Public Class Started
-        Implements IDisposable
-        Public Sub New()
-            NewProfile() : Start()
-        End Sub
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Global.telrato.My.MyProject.Forms.frm_cbc_main.Dispose()
-        End Sub
-    End Class
+    Implements IClassFixture(Of StartedProgram)
 
     <Fact>
     Public Sub New_belt_from_the_record_editor_gets_the_next_custom_ID_and_decimal_commas()

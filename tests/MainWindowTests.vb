@@ -1,25 +1,10 @@
 ''' <summary>The main window after a start: step summaries, results and advice, tabs, settings, window buttons.</summary>
-Public Class MainWindowFixture
-    Implements IDisposable
-    Public frm As frm_cbc_main
-
-    Public Sub New()
-        NewProfile()
-        frm = Start()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        frm.Dispose()
-        sLanguage = "de" : LanguageFile_Load()
-    End Sub
-End Class
-
 Public Class MainWindowTests
-    Implements IClassFixture(Of MainWindowFixture)
+    Implements IClassFixture(Of StartedProgram)
     Private ReadOnly frm As frm_cbc_main
 
-    Public Sub New(ByVal fx As MainWindowFixture)
-        frm = fx.frm
+    Public Sub New(ByVal fx As StartedProgram)
+        frm = fx.Main
     End Sub
 
     Private Function Result(ByVal sDesignation As String) As String

@@ -4,7 +4,6 @@ Public Class StartTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         Global.telrato.My.MyProject.Forms.frm_cbc_main.Dispose()
-        bExpired = False : sLanguage = "de" : LanguageFile_Load()
     End Sub
 
     <Fact>

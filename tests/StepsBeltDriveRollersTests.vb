@@ -1,30 +1,13 @@
-''' <summary>The main window started once with a fresh profile; each test begins from the default project.</summary>
-Public Class BeltDriveRollersMain
-    Implements IDisposable
-
-    Public ReadOnly Main As frm_cbc_main
-
-    Public Sub New()
-        NewProfile()
-        Main = Start()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        Main.Dispose()
-    End Sub
-
-End Class
-
 ''' <summary>
 ''' Steps 3 to 5 (belt, drive, rollers) through their dialogs' own handlers, then the results table
 ''' and advice list. What the modal dialogs do after ShowDialog returns is called in their place.
 ''' </summary>
 Public Class StepsBeltDriveRollersTests
-    Implements IClassFixture(Of BeltDriveRollersMain), IDisposable
+    Implements IClassFixture(Of StartedProgram), IDisposable
 
     Private ReadOnly frmMain As frm_cbc_main
 
-    Public Sub New(ByVal oMain As BeltDriveRollersMain)
+    Public Sub New(ByVal oMain As StartedProgram)
         frmMain = oMain.Main
         frmMain.CBC_Load(Application.StartupPath & "\data\default.cbc")
     End Sub

@@ -57,3 +57,18 @@ Module TestEnv
     End Sub
 
 End Module
+
+''' <summary>One start of the program with a fresh profile, shared by the tests of a class.</summary>
+Public Class StartedProgram
+    Implements IDisposable
+    Public ReadOnly Main As frm_cbc_main
+
+    Public Sub New()
+        NewProfile()
+        Main = Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Main.Dispose()
+    End Sub
+End Class
