@@ -77,12 +77,9 @@ Partial Public Class frm_cbc_main
     ''' </summary>
     Private iForm_Height_Min As Integer = 690
 
-    ''' <summary>
-    ''' Releases the mouse capture that the clicked control took on mouse down. Without this,
-    ''' Windows keeps routing mouse input to that control and the following non-client button
-    ''' message does not start a window drag.
-    ''' </summary>
-    Private Declare Function ReleaseCapture Lib "user32" Alias "ReleaseCapture" () As Integer
+    ' ReleaseCapture (stand-in for user32: stubs/User32.vb) releases the mouse capture that the
+    ' clicked control took on mouse down. Without this, mouse input keeps going to that control
+    ' and the following non-client button message does not start a window drag.
     ''' <summary>
     ''' Win32 message for a left button press in the non-client area, &amp;HA1 = 161 decimal.
     ''' Windows reacts to it as it would to a real press in that area.
@@ -93,12 +90,9 @@ Partial Public Class frm_cbc_main
     ''' a title bar press, which moves the window instead of resizing it.
     ''' </summary>
     Private Const HTCAPTION As Integer = 2
-    ''' <summary>
-    ''' Declared against the ANSI entry point SendMessageA. Sending WM_NCLBUTTONDOWN with HTCAPTION
-    ''' makes Windows treat the click as a press on a title bar, so its own move loop drags the
-    ''' borderless window.
-    ''' </summary>
-    Private Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByRef lParam As Object) As Integer
+    ' SendMessage (stand-in for user32: stubs/User32.vb) with WM_NCLBUTTONDOWN and HTCAPTION
+    ' treats the click as a press on a title bar, so a move loop drags the borderless window
+    ' until the left button is released.
 
 #End Region
 
