@@ -44,17 +44,28 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub Settings_are_saved_and_a_language_change_recaptions_the_main_window()
-        Dim frmSettings As New frm_cbc_settings
-        frmSettings.Show()
-        frmSettings.ComboBox_Language.SelectedItem = "english"
-        frmSettings.CheckBox_LoadLast.Checked = True
-        Click(frmSettings, "btn_Accept_Click")
-        Invoke(frm, "Language_Set")
+    Public Sub Settings_are_saved_and_a_language_change_recaptions_the_main_window_and_its_results()
+        ' The settings button's dialog, answered as soon as it shows with the language of sChoice.
+        Dim sChoice As String = "english"
+        Dim frmSettings As frm_cbc_settings = Global.telrato.My.MyProject.Forms.frm_cbc_settings
+        Dim hAnswer As EventHandler = Sub()
+                                          frmSettings.ComboBox_Language.SelectedItem = sChoice
+                                          frmSettings.CheckBox_LoadLast.Checked = True
+                                          Click(frmSettings, "btn_Accept_Click")
+                                      End Sub
+        AddHandler frmSettings.Shown, hAnswer
+        Click(frm, "Button_Settings_General_Click")
         Assert.Equal("Belt Conveyor Calculation", frm.Text)
+        Assert.NotNull(Result("Belt speed - v"))
         Ini_Load(sAppDataFolder & "/TelraTo4/cbc.ini")
         Assert.Equal("en", sLanguage)
         Assert.True(bLoadLast)
+        sChoice = "deutsch"
+        frmSettings.Dispose()
+        frmSettings = Global.telrato.My.MyProject.Forms.frm_cbc_settings
+        AddHandler frmSettings.Shown, hAnswer
+        Click(frm, "Button_Settings_General_Click")
+        Assert.NotNull(Result("Fördergeschwindigkeit - v"))
     End Sub
 
 End Class

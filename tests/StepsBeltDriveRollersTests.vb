@@ -81,12 +81,19 @@ Public Class StepsBeltDriveRollersTests
     End Sub
 
     <Fact>
-    Public Sub Belt_length_off_the_pitch_of_an_equated_profile_offers_the_two_nearest_lengths()
+    Public Sub Belt_length_off_the_pitch_of_an_equated_sidewall_offers_the_two_nearest_lengths()
         BeltWithSelectedBelt()
-        iBelt_BP_Manager_Mode = 21 : iBeltProfil_ViewMode = 22
+        ' Type 6, the corrugated sidewall, is the last type, which the transverse list leaves out.
+        iBelt_BP_Manager_Mode = 11 : iBeltProfil_ViewMode = 12
         Dim frm As frm_cbc_beltprofil_manager = Global.telrato.My.MyProject.Forms.frm_cbc_beltprofil_manager
         frm.Show()
+        Assert.DoesNotContain(frm.ComboBox_ProfileType.Items.Cast(Of String), Function(sItem) sItem.EndsWith("Wellkante"))
+        frm.Dispose()
+        iBelt_BP_Manager_Mode = 21 : iBeltProfil_ViewMode = 22
+        frm = Global.telrato.My.MyProject.Forms.frm_cbc_beltprofil_manager
+        frm.Show()
         frm.ComboBox_ProfileType.SelectedIndex = 6 : frm.TextBox_P.Text = "300" : frm.CheckBox_Equate.Checked = True
+        Assert.EndsWith("Wellkante", CStr(frm.ComboBox_ProfileType.SelectedItem))
         Assert.True(frm.Button_Warning_L.Visible)
         ' What Button_Warning_L opens: 10000 mm lies between 33 and 34 pitches of 300 mm.
         Dim frmLength As frm_cbc_change_beltlength = Global.telrato.My.MyProject.Forms.frm_cbc_change_beltlength
