@@ -120,6 +120,10 @@ Partial Public Class frm_cbc_beltprofil_editor
 
         Dim bgColor As Color
         ' e.Index is the row being drawn, not the selected row. Each item is taken as a string.
+        If e.Index < 0 Then
+            e.DrawBackground()
+            Exit Sub
+        End If
         Dim sItemText As String = Me.ComboBox_ProfileType.Items(e.Index)
         ' Highlighted or selected rows get the system background. Other rows alternate: even
         ' indexes are grey-blue (225, 228, 232) and odd ones are WhiteSmoke.
@@ -127,7 +131,9 @@ Partial Public Class frm_cbc_beltprofil_editor
             e.DrawBackground()
         Else
             bgColor = IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke)
-            e.Graphics.FillRectangle(New SolidBrush(bgColor), e.Bounds)
+            Using bgBrush As New SolidBrush(bgColor)
+                e.Graphics.FillRectangle(bgBrush, e.Bounds)
+            End Using
         End If
         With My.Forms.frm_cbc_beltprofil
             ' Item text must be at least two characters long, or Substring throws. Its first two
@@ -154,7 +160,9 @@ Partial Public Class frm_cbc_beltprofil_editor
         ' The two-character code is stripped, so only the rest of the item text is drawn. It
         ' starts at the row's left edge, 3 px down.
         sItemText = sItemText.Substring(2)
-        e.Graphics.DrawString(sItemText, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y + 3)
+        Using textBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(sItemText, e.Font, textBrush, e.Bounds.X, e.Bounds.Y + 3)
+        End Using
     End Sub
 
     ''' <summary>
