@@ -34,8 +34,10 @@ Public Class frm_cbc_alphacalc
         'Buttons skalieren + platzieren:
         Button_Accept.Left = Me.ClientSize.Width - 246 - (3)
         ' bAlphaCalc_Apply is read here as input: Accept is shown only if the flag is True on
-        ' load. The two command buttons later write it as output.
+        ' load. It is then set to False, so closing the window counts as Cancel; the two command
+        ' buttons later write it as output.
         Button_Accept.Visible = bAlphaCalc_Apply
+        bAlphaCalc_Apply = False
         ' Accept sits at width - 249 and Cancel at width - 127. With width 676 these are 427 and
         ' 549: both 116 px wide, 6 px apart, 11 px from the right edge.
         Button_Cancel.Left = Me.ClientSize.Width - 124 - (3)
@@ -976,8 +978,8 @@ Public Class frm_cbc_alphacalc
         '   Abbrechen - schliessen	
         '-----------------------------------------------------------------------------------------------------
         bAlphaCalc_Apply = False
-        ' Only the two command buttons write bAlphaCalc_Apply in this form: Accept writes True,
-        ' Cancel False. The globals are left as they are either way.
+        ' Load sets bAlphaCalc_Apply to False; the two command buttons write it later: Accept
+        ' writes True, Cancel False. The globals are left as they are either way.
         Me.Close()
         '--------------------------------------------------------------------------------------------------------------------------------
     End Sub
@@ -987,8 +989,8 @@ Public Class frm_cbc_alphacalc
         '   Werte übernehmen und schliessen
         '-----------------------------------------------------------------------------------------------------
         bAlphaCalc_Apply = True
-        ' Accept does not recalculate: the globals hold the values of the last Berechnung, not
-        ' edits made since.
+        ' Accept recalculates first, so the globals hold the values of the current text boxes.
+        Call Berechnung()
         Me.Close()
         '--------------------------------------------------------------------------------------------------------------------------------
     End Sub
