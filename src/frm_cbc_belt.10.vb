@@ -33,7 +33,7 @@ Partial Public Class frm_cbc_belt
         ' is raised before each store, so a 101st mismatch raises IndexOutOfRangeException.
         ReDim Error_Prof(100)
 
-        For y = 1 To iCBC_Belt_LP_Anz
+        For y = 1 To iBelt_LP_Anz
             ' The first character of column 0 picks the catalogue. Entries starting with any other
             ' character are neither checked nor updated, and an empty key throws here.
             Prof_Type = sBelt_LongProf(y, 0).Substring(0, 1)
