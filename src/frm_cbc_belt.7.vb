@@ -192,10 +192,13 @@ Partial Public Class frm_cbc_belt
         iBelt_BP_Manager_Mode = 12 '11=Add, 12=Edit, 13=Mode
         iBeltProfil_ViewMode = 12    ' 12=Edit, 13=Mode
         frm_cbc_beltprofil_manager.ShowDialog()
-        ' Here the grid is refilled whatever the dialog's outcome, and no recalculation follows,
-        ' unlike the Edit button.
+        ' Here the grid is refilled whatever the dialog's outcome; the calculation is rerun only
+        ' when the dialog reported a change, as with the Edit button.
         Fill_DGV_TransProf()
         TB_Manager()
+        If bBeltData_Changed = False Then Exit Sub
+        bBelt_CalcButton_waspressed = False
+        Berechnung()
 
     End Sub
 
