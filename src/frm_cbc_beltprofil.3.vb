@@ -77,7 +77,7 @@ Partial Class frm_cbc_beltprofil
             .Columns("Dim_B").Width = 55
             .Columns("Dim_B").DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
             .Columns("Dim_B").Visible = True
-            ' The cells receive Decimal values from CDec, so automatic sorting orders them
+            ' The cells receive Decimal values from ToCatalogueDecimal, so automatic sorting orders them
             ' numerically, 9 before 10, instead of as text.
             .Columns("Dim_B").ValueType = GetType(Decimal)
 
@@ -449,9 +449,9 @@ Partial Class frm_cbc_beltprofil
                     End Select
                 End If
 
-                ' The search assigns bProfile outright instead of only clearing it. The status-9,
-                ' belt-type and shareware checks therefore have to stay below it; moved above, a
-                ' text match would bring those rows back.
+                ' The search only clears bProfile, like the status-9, belt-type and shareware
+                ' checks below it, so a text match never brings back a row another filter
+                ' excluded.
                 If bBeltProfiles_Search = True Then
 
                     'Searchtext from Cell
@@ -509,9 +509,7 @@ Partial Class frm_cbc_beltprofil
                         End If
                     Next
 
-                    If bBeltProfiles_ProfileFound = True Then
-                        bProfile = True
-                    Else
+                    If bBeltProfiles_ProfileFound = False Then
                         bProfile = False
                     End If
 
@@ -590,10 +588,10 @@ Partial Class frm_cbc_beltprofil
                             End Select
 
                             ' Numeric fields hold "-" for no value, which is shown as 0. Any other
-                            ' text CDec cannot parse, including an empty field, raises an
-                            ' exception here and leaves the fill unfinished. Unlike Val in the
-                            ' filter above, CDec reads the decimal separator of the current
-                            ' culture.
+                            ' text ToCatalogueDecimal cannot parse, including an empty field, raises
+                            ' an exception here and leaves the fill unfinished. Like Val in the
+                            ' filter above, ToCatalogueDecimal reads a comma or a dot as the decimal
+                            ' separator, whatever the current culture.
                             If sC_BeltProfiles(iProfileIndex, 9) = "-" Then
                                 sProfileDim_B = "0"
                             Else
@@ -709,27 +707,27 @@ Partial Class frm_cbc_beltprofil
                                 sC_BeltProfiles(iProfileIndex, 3), _
                                 sC_BeltProfiles(iProfileIndex, 4), _
                                 sProfileBez, _
-                                CDec(sProfileDim_B), _
-                                CDec(sProfileDim_H), _
-                                CDec(sProfileDim_S), _
-                                CDec(sProfileDim_T), _
-                                CDec(sProfileDim_P), _
+                                ToCatalogueDecimal(sProfileDim_B), _
+                                ToCatalogueDecimal(sProfileDim_H), _
+                                ToCatalogueDecimal(sProfileDim_S), _
+                                ToCatalogueDecimal(sProfileDim_T), _
+                                ToCatalogueDecimal(sProfileDim_P), _
                                 sProfileBezLXType, _
-                                CDec(sProfileAbm), _
+                                ToCatalogueDecimal(sProfileAbm), _
                                 sC_BeltProfiles(iProfileIndex, 16), _
                                 sC_BeltProfiles(iProfileIndex, 17), _
-                                CDec(sProfileDim_L), _
-                                CDec(sProfilekg_m), _
-                                CDec(sProfilemE), _
-                                CDec(sProfileTP_a_min), _
-                                CDec(sProfileTP_d_min), _
-                                CDec(sProfileLP_a_min), _
-                                CDec(sProfileLP_dT_min), _
-                                CDec(sProfileLP_dL_min), _
-                                CDec(sProfiled2_min), _
-                                CDec(sProfileTemp_Min), _
-                                CDec(sProfileTemp_Max), _
-                                CDec(sProfilehardness), _
+                                ToCatalogueDecimal(sProfileDim_L), _
+                                ToCatalogueDecimal(sProfilekg_m), _
+                                ToCatalogueDecimal(sProfilemE), _
+                                ToCatalogueDecimal(sProfileTP_a_min), _
+                                ToCatalogueDecimal(sProfileTP_d_min), _
+                                ToCatalogueDecimal(sProfileLP_a_min), _
+                                ToCatalogueDecimal(sProfileLP_dT_min), _
+                                ToCatalogueDecimal(sProfileLP_dL_min), _
+                                ToCatalogueDecimal(sProfiled2_min), _
+                                ToCatalogueDecimal(sProfileTemp_Min), _
+                                ToCatalogueDecimal(sProfileTemp_Max), _
+                                ToCatalogueDecimal(sProfilehardness), _
                                 sC_BeltProfiles(iProfileIndex, 28), _
                                 sC_BeltProfiles(iProfileIndex, 29), _
                                 sC_BeltProfiles(iProfileIndex, 30), _
@@ -859,27 +857,27 @@ Partial Class frm_cbc_beltprofil
                                 sS_BeltProfiles(iProfileIndex, 3), _
                                 sS_BeltProfiles(iProfileIndex, 4), _
                                 sProfileBez, _
-                                CDec(sProfileDim_B), _
-                                CDec(sProfileDim_H), _
-                                CDec(sProfileDim_S), _
-                                CDec(sProfileDim_T), _
-                                CDec(sProfileDim_P), _
+                                ToCatalogueDecimal(sProfileDim_B), _
+                                ToCatalogueDecimal(sProfileDim_H), _
+                                ToCatalogueDecimal(sProfileDim_S), _
+                                ToCatalogueDecimal(sProfileDim_T), _
+                                ToCatalogueDecimal(sProfileDim_P), _
                                 sProfileBezLXType, _
-                                CDec(sProfileAbm), _
+                                ToCatalogueDecimal(sProfileAbm), _
                                 sS_BeltProfiles(iProfileIndex, 16), _
                                 sS_BeltProfiles(iProfileIndex, 17), _
-                                CDec(sProfileDim_L), _
-                                CDec(sProfilekg_m), _
-                                CDec(sProfilemE), _
-                                CDec(sProfileTP_a_min), _
-                                CDec(sProfileTP_d_min), _
-                                CDec(sProfileLP_a_min), _
-                                CDec(sProfileLP_dT_min), _
-                                CDec(sProfileLP_dL_min), _
-                                CDec(sProfiled2_min), _
-                                CDec(sProfileTemp_Min), _
-                                CDec(sProfileTemp_Max), _
-                                CDec(sProfilehardness), _
+                                ToCatalogueDecimal(sProfileDim_L), _
+                                ToCatalogueDecimal(sProfilekg_m), _
+                                ToCatalogueDecimal(sProfilemE), _
+                                ToCatalogueDecimal(sProfileTP_a_min), _
+                                ToCatalogueDecimal(sProfileTP_d_min), _
+                                ToCatalogueDecimal(sProfileLP_a_min), _
+                                ToCatalogueDecimal(sProfileLP_dT_min), _
+                                ToCatalogueDecimal(sProfileLP_dL_min), _
+                                ToCatalogueDecimal(sProfiled2_min), _
+                                ToCatalogueDecimal(sProfileTemp_Min), _
+                                ToCatalogueDecimal(sProfileTemp_Max), _
+                                ToCatalogueDecimal(sProfilehardness), _
                                 sS_BeltProfiles(iProfileIndex, 28), _
                                 sS_BeltProfiles(iProfileIndex, 29), _
                                 sS_BeltProfiles(iProfileIndex, 30), _
@@ -964,5 +962,13 @@ Partial Class frm_cbc_beltprofil
         DGV_BeltProfiles.Focus()
 
     End Sub
+
+    ''' <summary>
+    ''' Reads a catalogue number with a comma or a dot as decimal separator, independent of the
+    ''' current culture.
+    ''' </summary>
+    Private Function ToCatalogueDecimal(ByVal sValue As String) As Decimal
+        Return Decimal.Parse(Replace(sValue, ",", "."), Globalization.CultureInfo.InvariantCulture)
+    End Function
 
 End Class
