@@ -300,8 +300,9 @@ Partial Public Class frm_cbc_beltprofil_editor
         If ((CInt(e.State) And &H40 Or CInt(e.State) And &H1) <> 0) Then
             e.DrawBackground()
         Else
-            Dim bkBrush As New SolidBrush(CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color))
-            e.Graphics.FillRectangle(bkBrush, e.Bounds)
+            Using bkBrush As New SolidBrush(CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color))
+                e.Graphics.FillRectangle(bkBrush, e.Bounds)
+            End Using
         End If
 
         With frm_cbc_editor_belts
@@ -354,9 +355,11 @@ Partial Public Class frm_cbc_beltprofil_editor
 
         ' The two-digit prefix is cut off, so only the spaces and the colour name are drawn.
         sItemText = sItemText.Substring(2)
-        e.Graphics.DrawString(sItemText, e.Font, _
-                              New SolidBrush(e.ForeColor), _
-                              e.Bounds.X, e.Bounds.Y)
+        Using fgBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(sItemText, e.Font, _
+                                  fgBrush, _
+                                  e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub Button_Combo_Color_Click(sender As System.Object, e As System.EventArgs) Handles Button_Combo_Color.Click
