@@ -13,7 +13,7 @@ Partial Public Class frm_cbc_beltprofil_editor
     Private Sub TextBox_T_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox_T.Leave
         Dim thereValue As Decimal
         With Me.TextBox_T
-            If (Len(.Text) = 0 Or Val(.Text) = 0) Then
+            If (Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0) Then
                 .Text = "0"
             ElseIf (Mid(.Text, 1, 1) = ".") Then
                 .Text = "0" & .Text
