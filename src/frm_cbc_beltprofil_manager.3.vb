@@ -183,8 +183,8 @@ Partial Public Class frm_cbc_beltprofil_manager
                 CheckBox_FDA.Checked = CBool(sBelt_TransProf(iBelt_TP_Index, 27))
                 CheckBox_Halal.Checked = CBool(sBelt_TransProf(iBelt_TP_Index, 28))
                 ' Remarks are stored on one line with " | " between lines. Each separator becomes
-                ' a carriage return for display.
-                sDumm = Replace(sBelt_TransProf(iBelt_TP_Index, 29), " | ", vbCr)
+                ' a line break for display.
+                sDumm = Replace(sBelt_TransProf(iBelt_TP_Index, 29), " | ", vbCrLf)
                 TextBox_Bem.Text = sDumm
                 ' Column 30 restores bBP_Manager_Lfix, while new profiles set it to False.
                 bBP_Manager_Lfix = CBool(sBelt_TransProf(iBelt_TP_Index, 30))
