@@ -276,10 +276,10 @@ Partial Public Class frm_cbc_beltprofil_manager
         dBP_Manager_p = Val(Replace(TextBox_P.Text, ",", "."))
 
         'Fixe Profillänge
-        If bBP_Manager_Lfix = False Then
+        If bBP_Manager_Lfix = False And dBP_Manager_kgm <> 0 Then
             ' With no fixed length, the piece weight is derived from weight per metre times length
-            ' / 1000. For example, 0.5 × 2000 / 1000 = 1. Any value typed into TextBox_mE is
-            ' overwritten here.
+            ' / 1000. For example, 0.5 × 2000 / 1000 = 1. A value typed into TextBox_mE is
+            ' overwritten here unless the weight per metre is 0.
             dBP_Manager_mE = ((dBP_Manager_kgm * dBP_Manager_pl) / 1000) 'kg/m
             ' InvariantCulture writes a point so the value can be re-read by Val on the next run.
             TextBox_mE.Text = Math.Round(dBP_Manager_mE, iBeltCalc_Dec).ToString("G", CultureInfo.InvariantCulture)
