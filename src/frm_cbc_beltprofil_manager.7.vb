@@ -399,6 +399,7 @@ Partial Public Class frm_cbc_beltprofil_manager
 
     Private Sub ComboBox_Color_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ComboBox_Color.DrawItem
 
+        If e.Index < 0 Then Exit Sub
         Dim p_str As String = CType(ComboBox_Color.Items.Item(e.Index), String)
         ' Selected or hot-tracked rows use the system highlight. Other rows alternate: even
         ' indexes get RGB(225, 228, 232) and odd ones WhiteSmoke.
@@ -407,7 +408,9 @@ Partial Public Class frm_cbc_beltprofil_manager
         Else
             Dim p_color As System.Drawing.Color
             p_color = CType(IIf((e.Index Mod 2 = 0), System.Drawing.Color.FromArgb(225, 228, 232), System.Drawing.Color.WhiteSmoke), System.Drawing.Color)
-            e.Graphics.FillRectangle(New System.Drawing.SolidBrush(p_color), e.Bounds)
+            Using p_brush As New System.Drawing.SolidBrush(p_color)
+                e.Graphics.FillRectangle(p_brush, e.Bounds)
+            End Using
         End If
 
         With frm_cbc_editor_belts
@@ -442,7 +445,9 @@ Partial Public Class frm_cbc_beltprofil_manager
         ' Removes the prefix but keeps the nine spaces behind it. Because the text is drawn at
         ' Bounds.X, those spaces push the colour name past the 20x12 swatch drawn at Left + 2.
         p_str = p_str.Substring(2)
-        e.Graphics.DrawString(p_str, e.Font, New System.Drawing.SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using p_textBrush As New System.Drawing.SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(p_str, e.Font, p_textBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub Button_Combo_Color_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Combo_Color.Click
