@@ -182,6 +182,7 @@ Partial Public Class frm_cbc_beltprofil_manager
 
     Private Sub ComboBox_ProfileType_DrawItem(sender As System.Object, e As System.Windows.Forms.DrawItemEventArgs) Handles ComboBox_ProfileType.DrawItem
 
+        If e.Index < 0 Then Return
         Dim strTyp As String = CStr(ComboBox_ProfileType.Items.Item(e.Index))
         Dim sRGB_backcolor As Color
 
@@ -193,7 +194,9 @@ Partial Public Class frm_cbc_beltprofil_manager
         Else
             ' Even rows get a grey-blue fill and odd rows WhiteSmoke.
             sRGB_backcolor = CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            e.Graphics.FillRectangle(New SolidBrush(sRGB_backcolor), e.Bounds)
+            Using brBack As New SolidBrush(sRGB_backcolor)
+                e.Graphics.FillRectangle(brBack, e.Bounds)
+            End Using
         End If
 
         With frm_cbc_beltprofil
@@ -220,7 +223,9 @@ Partial Public Class frm_cbc_beltprofil_manager
         ' Only the text after the code is drawn.
         strTyp = strTyp.Substring(2)
 
-        e.Graphics.DrawString(strTyp, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y + 3)
+        Using brText As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(strTyp, e.Font, brText, e.Bounds.X, e.Bounds.Y + 3)
+        End Using
 
     End Sub
 
