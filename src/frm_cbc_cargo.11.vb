@@ -565,6 +565,7 @@ Partial Public Class frm_cbc_cargo
 
 
         Dim sItemText As String
+        If e.Index < 0 Then Exit Sub
         sItemText = ComboBox_Unit_Aq.Items(e.Index)
         Dim itemBackColor As Color
         ' Hot or selected items use the system highlight; other rows alternate between grey-blue
@@ -573,10 +574,14 @@ Partial Public Class frm_cbc_cargo
             e.DrawBackground()
         Else
             itemBackColor = IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke)
-            e.Graphics.FillRectangle(New SolidBrush(itemBackColor), e.Bounds)
+            Using oBackBrush As New SolidBrush(itemBackColor)
+                e.Graphics.FillRectangle(oBackBrush, e.Bounds)
+            End Using
         End If
 
-        e.Graphics.DrawString(sItemText, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using oForeBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(sItemText, e.Font, oForeBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
 
     End Sub
 
