@@ -417,6 +417,7 @@ Partial Public Class frm_cbc_cargo
 
     Private Sub ComboBox_Unit_LW_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ComboBox_Unit_LW.DrawItem
         'entspricht der Eigenschaft DrawItems = TRUE
+        If e.Index < 0 Then Exit Sub
         Dim i As String = ComboBox_Unit_LW.Items(e.Index)
         Dim cbcolor As Color
 
@@ -427,10 +428,14 @@ Partial Public Class frm_cbc_cargo
         Else
             ' Rows alternate between two background colours by even or odd index.
             cbcolor = CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            e.Graphics.FillRectangle(New SolidBrush(cbcolor), e.Bounds)
+            Using br As New SolidBrush(cbcolor)
+                e.Graphics.FillRectangle(br, e.Bounds)
+            End Using
         End If
 
-        e.Graphics.DrawString(i, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using brText As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(i, e.Font, brText, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub ComboBox_Unit_LW_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Unit_LW.SelectedIndexChanged
@@ -483,6 +488,7 @@ Partial Public Class frm_cbc_cargo
     'Reihen farblich markieren
     Private Sub ComboBox_Unit_LW_Stck_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ComboBox_Unit_LW_Stck.DrawItem
         'entspricht der Eigenschaft DrawItems = TRUE
+        If e.Index < 0 Then Exit Sub
         Dim i As String = ComboBox_Unit_LW_Stck.Items(e.Index)
         Dim cbcolor As Color
 
