@@ -552,6 +552,9 @@ Partial Public Class frm_cbc_cargo
                         dCargoCalc_GC_n_max = dCargoCalc_GC_n_max * dTemp_Lanes
                     End If
                     '-- Stückzahl bei m_gx = 0 (als Reichweitengrenze))-----------------
+                Else
+                    dCargoCalc_GC_n = 0
+                    dCargoCalc_GC_n_max = 0
                 End If
 
                 ' With a negative gap the items overlap, and the maximum is set to the regular
