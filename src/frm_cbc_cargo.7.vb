@@ -34,7 +34,7 @@ Partial Public Class frm_cbc_cargo
 		' or shown.
 		If bCargo_Start Then Exit Sub
 		
-		dCargoCalc_Cargo_LW = Val(TextBox_LW.Text)
+		dCargoCalc_Cargo_LW = Val(Replace(TextBox_LW.Text, ",", "."))
 		
 		
 		' Converts the throughput to kg/s. Example: with unit 9, 360 gives 360 * 1000 / 3600 = 100
@@ -318,7 +318,7 @@ Partial Public Class frm_cbc_cargo
 							dZE_H_oben = Math.Tan(TelraTo.dCargoCalc_BM_Beta * Math.PI / 180) * dZE_B_MGrund_ohne_R / 2 '% H_oben  = TAN ( BETA * PI( ) / 180 ) * ZE_B_MGr_oR / 2
 							dZE_H_unten = TelraTo.dCargoCalc_BM_Height_mid - dZE_H_oben '% H_unten = BHM - H_oben
 							dZE_R_H_unten = TelraTo.dCargoCalc_BM_BeltRadius - dZE_H_unten '% ZE_R_H_unten                        = BG - H_unten
-							dZE_MB3_Hilfswinkel_Beta = Math.Asin((dZE_R_H_unten * Math.Sin((90 + TelraTo.dCargoCalc_BM_Beta) * Math.PI / 180)) / 200) * 180 / Math.PI '% ZE_MB3_Hilfswinkel_Beta     = ASIN ( ZE_R_H_unten          * SIN ( ( 90 + BETA ) * PI( ) / 180 ) / 200 ) * 180 / PI ( )                                   'nicht normengerecht
+							dZE_MB3_Hilfswinkel_Beta = Math.Asin((dZE_R_H_unten * Math.Sin((90 + TelraTo.dCargoCalc_BM_Beta) * Math.PI / 180)) / TelraTo.dCargoCalc_BM_BeltRadius) * 180 / Math.PI '% ZE_MB3_Hilfswinkel_Beta     = ASIN ( ZE_R_H_unten          * SIN ( ( 90 + BETA ) * PI( ) / 180 ) / BG ) * 180 / PI ( )                                   'nicht normengerecht
 							dZE_MB3_Bogenwinkel = 90 - TelraTo.dCargoCalc_BM_Beta - dZE_MB3_Hilfswinkel_Beta '% ZE_MB3_Bogenwinkel        = 90 - BETA         - ZE_MB3_Hilfswinkel_Beta
 							dZE_MB3_Bogenlaenge = (Math.PI * TelraTo.dCargoCalc_BM_BeltRadius * dZE_MB3_Bogenwinkel) / 180 '% ZE_MB3_Bogenlaeng     = ( ( PI ( ) * BG * ZE_MB3_Bogenwinkel ) / 180 )                                 'nicht normengerecht
 							TelraTo.dCargoCalc_BM_b_used = dZE_B_MGrund_ohne_R + dZE_MB3_Bogenlaenge + dZE_MB3_Bogenlaenge '% B_used                            = ZE_B_MGr_oR  + ZE_MB3_Bogenlaeng   + ZE_MB3_Bogenlaeng
