@@ -38,11 +38,13 @@ Partial Public Class frm_cbc_cargo
                     Else
                         PictureBox_Warning_dy.Visible = False
                     End If
+                Else
+                    PictureBox_Warning_dy.Visible = False
                 End If
 
 
-                Label_GC_Result_b_used.Text = dCargoCalc_GC_b_used
-                Label_GC_Result_bmin.Text = dCargoCalc_GC_bmin.ToString
+                Label_GC_Result_b_used.Text = Math.Round(dCargoCalc_GC_b_used, iCargo_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
+                Label_GC_Result_bmin.Text = Math.Round(dCargoCalc_GC_bmin, iCargo_Dec).ToString("G", System.Globalization.CultureInfo.InvariantCulture)
                 Show_GFX_GC()
 
             Case Else
@@ -144,6 +146,13 @@ Partial Public Class frm_cbc_cargo
         ' A zero row length would make the scale a division by zero. Nothing is drawn, and
         ' PictureBox1 keeps its previous image.
         If lng_gx_page = 0 Then
+            arrow_right.Dispose()
+            myAlphaPen.Dispose()
+            myArrowPen.Dispose()
+            myBoldPen.Dispose()
+            myPen.Dispose()
+            Bearbeitungsflaeche.Dispose()
+            myBitmap.Dispose()
             Exit Sub
         End If
 
@@ -265,6 +274,12 @@ Partial Public Class frm_cbc_cargo
 
         'PALLETENMAUS
         Bearbeitungsflaeche.DrawIcon(arrow_right, lines_color_outer_right + 20, lines_y_max - 32)
+        arrow_right.Dispose()
+        myAlphaPen.Dispose()
+        myArrowPen.Dispose()
+        myBoldPen.Dispose()
+        myPen.Dispose()
+        Bearbeitungsflaeche.Dispose()
 
         PictureBox1.Image = myBitmap
     End Sub
