@@ -849,9 +849,20 @@ Partial Public Class frm_cbc_cargo
                 'ENDE Beidseitig Winkelentwurf BC4, BC5
         End Select
 
+        Pen_Line.Dispose()
+        Pen_Volume.Dispose()
+        Pen_Volume_perpendicular.Dispose()
+        Pen_Volume_perpendicular_blue.Dispose()
+        Pen_Construction_lines.Dispose()
+        Pen_Construction_lines_2.Dispose()
+        Pen_Red.Dispose()
+        g.Dispose()
+
         ' Everything is drawn before this assignment, so PictureBox2 only receives a finished
         ' image.
+        Dim oldImage As Image = PictureBox2.Image
         PictureBox2.Image = bmp
+        If oldImage IsNot Nothing Then oldImage.Dispose()
 
     End Sub
 #End Region
