@@ -41,7 +41,13 @@ Partial Public Class frm_cbc_drive
         Else
             dDrive_nAT_erf = 0
         End If
-        dDrive_nMot_erf = dDrive_nAT_erf * dDrive_i
+        If Not bDrive_GearRatio Then
+            dDrive_nMot_erf = dDrive_nAT_erf
+        ElseIf dDrive_z1 > 0 Then
+            dDrive_nMot_erf = dDrive_nAT_erf * dDrive_z2 / dDrive_z1
+        Else
+            dDrive_nMot_erf = 0
+        End If
         '---------------------------------------------------------------------------------------------------------
         'Show_results
         Label_v_erf_Result.Text = Math.Round(dCBC_Cargo_v_ms, iDrive_Dec).ToString("G", CultureInfo.InvariantCulture)
@@ -386,18 +392,18 @@ Partial Public Class frm_cbc_drive
     Private Sub TextBox_dAT_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_dAT.KeyPress
         With TextBox_dAT
             ' Allows digits, backspace and a single decimal point. A comma is turned into a dot,
-            ' and a leading separator becomes "0.". AppendText always adds at the end of the text,
-            ' not at the caret.
+            ' and a leading separator becomes "0.". The separator goes in at the caret and replaces
+            ' any selected text.
             Select Case Asc(e.KeyChar)
                 Case 44, 46                 'Comma, dot
                     If .Text.IndexOf(".") > -1 Then
                         e.Handled = True
                     Else
-                        If .Text.Length = 0 Then
-                            .AppendText("0.")
+                        If .Text.Length = .SelectionLength Then
+                            .SelectedText = "0."
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
