@@ -7,6 +7,7 @@ Partial Public Class frm_cbc_editor_beltdata
     ''' is drawn, so every item must be at least two characters long.
     ''' </summary>
     Private Sub ComboBox_Color_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ComboBox_Color.DrawItem
+        If e.Index < 0 Then Exit Sub
         Dim s As String = CStr(ComboBox_Color.Items(e.Index))
 
         ' Draw the background for the item being painted.
@@ -16,7 +17,9 @@ Partial Public Class frm_cbc_editor_beltdata
         Else
             ' Rows that are neither hot nor selected alternate by index: even rows get the grey
             ' (225, 228, 232) and odd rows get WhiteSmoke.
-            e.Graphics.FillRectangle(New SolidBrush(IIf((e.Index Mod 2) = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke)), e.Bounds)
+            Using bgBrush As New SolidBrush(IIf((e.Index Mod 2) = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke))
+                e.Graphics.FillRectangle(bgBrush, e.Bounds)
+            End Using
         End If
         'Draw Image For Item
         With frm_cbc_editor_belts
@@ -71,10 +74,12 @@ Partial Public Class frm_cbc_editor_beltdata
         s = s.Substring(2)
         ' The text starts at the item's left edge, like the swatch, so any room for the swatch has
         ' to come from the text after the prefix.
-        e.Graphics.DrawString(s, _
-            e.Font, _
-            New SolidBrush(e.ForeColor), _
-            e.Bounds.X, e.Bounds.Y)
+        Using textBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(s, _
+                e.Font, _
+                textBrush, _
+                e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub ComboBox_Color_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBox_Color.SelectedIndexChanged
