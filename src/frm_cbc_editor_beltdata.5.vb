@@ -10,7 +10,7 @@ Partial Public Class frm_cbc_editor_beltdata
         Dim x As Decimal
         With TextBox_HT
             ' ###########################################
-            If Len(.Text) = 0 Or Val(.Text) = 0 Then
+            If Len(.Text) = 0 Or Val(Replace(.Text, ",", ".")) = 0 Then
                 ' Val returns 0 for empty text and reads only a point as decimal separator, so "",
                 ' "0", "000", "0." and "." all end up as "0". Or evaluates both operands, which is
                 ' harmless here because Len and Val both accept empty text.
@@ -65,7 +65,7 @@ Partial Public Class frm_cbc_editor_beltdata
                             e.Handled = True
                         Else
                             ' ### sonst
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
