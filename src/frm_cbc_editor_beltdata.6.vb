@@ -19,7 +19,7 @@ Partial Public Class frm_cbc_editor_beltdata
 
         tbx = TextBox_pzul4
 
-        If Len(tbx.Text) = 0 Or Val(tbx.Text) = 0 Then
+        If Len(tbx.Text) = 0 Or Val(Replace(tbx.Text, ",", ".")) = 0 Then
             tbx.Text = "0"
         ElseIf Mid(tbx.Text, 1, 1) = "." Then
             tbx.Text = "0" & tbx.Text
