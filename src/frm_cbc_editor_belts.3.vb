@@ -772,9 +772,7 @@ Partial Public Class frm_cbc_editor_belts
 
                 Next
 
-                If bBelts_BeltFound Then
-                    bShowEntry = True
-                Else
+                If Not bBelts_BeltFound Then
                     bShowEntry = False
                 End If
 
