@@ -285,7 +285,7 @@ Partial Public Class frm_cbc_main
             Dim localRes As Microsoft.VisualBasic.MsgBoxResult = MsgBox(sLX_MSG(120, 2) & vbNewLine & sLX_MSG(120, 3), MsgBoxStyle.Question + MsgBoxStyle.YesNo, sLX_MSG(120, 1))
             If localRes = Microsoft.VisualBasic.MsgBoxResult.Yes Then
                 Dim sSaveFileName As String : sSaveFileName = ""
-                If Val(sCBC_FileNameShort) = -1 Then
+                If Len(sCBC_FileNameShort) > 4 Then
                     sSaveFileName = sCBC_FileNameShort.Substring(0, sCBC_FileNameShort.Length - 4) 'SName without extension!
                 Else
                     ' With no usable short name, the suggested name is today's date with dots
