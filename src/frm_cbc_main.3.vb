@@ -221,10 +221,10 @@ Partial Public Class frm_cbc_main
                 Answer = MsgBox(sLX_MSG(120, 2) & vbNewLine & sLX_MSG(120, 3), MsgBoxStyle.YesNo Or MsgBoxStyle.Question, sLX_MSG(120, 1))
                 If Answer = vbYes Then
                     Dim sName As String = ""
-                    ' Only when Val of the short name yields -1 is that name reused, with its last
-                    ' four characters cut off. Otherwise a name is built from the first project
-                    ' description line and today's date.
-                    If Val(sCBC_FileNameShort) = -1 Then
+                    ' Only when the short name is longer than its four-character extension is that
+                    ' name reused, with its last four characters cut off. Otherwise a name is built
+                    ' from the first project description line and today's date.
+                    If Len(sCBC_FileNameShort) > 4 Then
                         sName = (sCBC_FileNameShort.Substring(0, sCBC_FileNameShort.Length - 4))
                     Else
                         Dim sPrj As String = ""
@@ -333,7 +333,7 @@ Partial Public Class frm_cbc_main
         ' The interval is set on every tick, so only the first tick uses the interval from the
         ' designer; after that it is one second.
         Timer1.Interval = 1000
-        Dim tDate, tTime As Date
+        Dim tDate, tTime As String
         tDate = Date.Now.ToLongDateString
         tTime = Date.Now.ToLongTimeString
         Label_SB_DateTime.Text = "│  " & tDate & "  │  " & tTime & "  │"
