@@ -461,8 +461,11 @@ Partial Public Class frm_cbc_main
         If bExpired Then Return
 
         'check if its a first SaveFileDialog
-        If Len(sCBC_FileNameFull) < 7 Then CBC_SaveFileDialog()
-        CBC_Save(sCBC_FileNameFull)
+        If Len(sCBC_FileNameFull) < 7 Then
+            CBC_SaveFileDialog()
+        Else
+            CBC_Save(sCBC_FileNameFull)
+        End If
 
     End Sub
 
@@ -581,11 +584,15 @@ Partial Public Class frm_cbc_main
         ' and odd WhiteSmoke. Highlighted rows use the standard background.
         If ((e.State And DrawItemState.HotLight) Or (e.State And DrawItemState.Selected)) = 0 Then
             itemColor = CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            e.Graphics.FillRectangle(New SolidBrush(itemColor), e.Bounds)
+            Using backBrush As New SolidBrush(itemColor)
+                e.Graphics.FillRectangle(backBrush, e.Bounds)
+            End Using
         Else
             e.DrawBackground()
         End If
-        e.Graphics.DrawString(recentfile, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using textBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(recentfile, e.Font, textBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
 
