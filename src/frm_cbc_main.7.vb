@@ -43,6 +43,7 @@ Partial Public Class frm_cbc_main
             'Beschreibung mit "\n" (Protokolldesigner-Fehler) ersetzen durch ""
             If a = 5 Then
                 sPDescr(a) = Replace(sPDescr(a), vbLf, "")
+                If sPDescr(a) = "" Then sPDescr(a) = "-"
             End If
 
             'keine Kapitelnummern auf Export
