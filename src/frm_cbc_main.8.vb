@@ -76,6 +76,12 @@ Partial Public Class frm_cbc_main
 
         Select Case iCBC_CargoTyp
             Case 1
+                If dCBC_BeltLength > 0 Then
+                    dCBC_Main_Belt_kg_pro_m = dCBC_Belt_mG / (dCBC_BeltLength / 1000)
+                Else
+                    dCBC_Main_Belt_kg_pro_m = 0
+                End If
+
                 ' Half the belt mass is counted on the carrying run and half on the return run.
                 ' ST_proz is used as a fraction, with 1 - ST_proz applied to the roller part.
                 dCBC_Main_FU_OT_ST = dCBC_Belt_myT * 9.81D * (dCBC_Main_mCargo_kg + dCBC_Belt_mG / 2) * dCBC_Design_ST_proz
@@ -92,7 +98,7 @@ Partial Public Class frm_cbc_main
 
             Case 2
                 If dCBC_BeltLength > 0 Then
-                    ' This is assigned only for cargo type 2. The sag formulas below also read it.
+                    ' This is assigned for cargo types 1 and 2. The sag formulas below also read it.
                     dCBC_Main_Belt_kg_pro_m = dCBC_Belt_mG / (dCBC_BeltLength / 1000)
                 Else
                     dCBC_Main_Belt_kg_pro_m = 0
