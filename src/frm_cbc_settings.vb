@@ -114,10 +114,13 @@ Public Class frm_cbc_settings
         If (e.State And DrawItemState.HotLight Or e.State And DrawItemState.Selected) Then
             e.DrawBackground()
         Else
-            Dim _brushBackground = New SolidBrush(CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(&HE1, &HE4, &HE8), Color.WhiteSmoke), Drawing.Color))
-            e.Graphics.FillRectangle(_brushBackground, e.Bounds)
+            Using _brushBackground As New SolidBrush(CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(&HE1, &HE4, &HE8), Color.WhiteSmoke), Drawing.Color))
+                e.Graphics.FillRectangle(_brushBackground, e.Bounds)
+            End Using
         End If
-        e.Graphics.DrawString(itemText, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using _brushText As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(itemText, e.Font, _brushText, e.Bounds.X, e.Bounds.Y)
+        End Using
 
     End Sub
 
