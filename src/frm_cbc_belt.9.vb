@@ -22,7 +22,7 @@ Partial Public Class frm_cbc_belt
         ' Holds the design rows that differ, filled from index 1 so that pos(1)..pos(anz_mod) are
         ' the rows to update.
         Dim pos(100) As Integer
-        For i = 1 To iCBC_Belt_TP_Anz
+        For i = 1 To iBelt_TP_Anz
             ' The first character of column 0 picks the catalogue; rows starting with any other
             ' letter are neither counted nor updated.
             Select Case sBelt_TransProf(i, 0).Substring(0, 1)
