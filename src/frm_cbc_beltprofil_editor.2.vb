@@ -294,6 +294,7 @@ Partial Public Class frm_cbc_beltprofil_editor
     End Sub
 
     Private Sub ComboBox_Color_DrawItem(sender As System.Object, e As System.Windows.Forms.DrawItemEventArgs) Handles ComboBox_Color.DrawItem
+        If e.Index < 0 Then Exit Sub
         Dim sItemText As String = CStr(ComboBox_Color.Items(e.Index))
         ' A selected (&H1) or hot-lit (&H40) item gets the system highlight. Other items alternate
         ' grey and white by even or odd index.

@@ -210,6 +210,7 @@ Public Class frm_cbc_bulkmat_editor
         Dim iBackColor As Drawing.Color
 
         fnt = e.Font
+        If e.Index < 0 Then Exit Sub
         sText = ComboBox_Unit_Rho.Items.Item(e.Index)
 
 
@@ -219,9 +220,13 @@ Public Class frm_cbc_bulkmat_editor
             e.DrawBackground()
         Else
             iBackColor = IIf((e.Index Mod 2) = 0, Drawing.Color.FromArgb(225, 228, 232), Drawing.Color.WhiteSmoke)
-            e.Graphics.FillRectangle(New SolidBrush(iBackColor), e.Bounds)
+            Using oBackBrush As New SolidBrush(iBackColor)
+                e.Graphics.FillRectangle(oBackBrush, e.Bounds)
+            End Using
         End If
-        e.Graphics.DrawString(sText, fnt, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using oForeBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(sText, fnt, oForeBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
 
     End Sub
 

@@ -497,10 +497,14 @@ Partial Public Class frm_cbc_cargo
             e.DrawBackground()
         Else
             cbcolor = CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            e.Graphics.FillRectangle(New SolidBrush(cbcolor), e.Bounds)
+            Using br As New SolidBrush(cbcolor)
+                e.Graphics.FillRectangle(br, e.Bounds)
+            End Using
         End If
 
-        e.Graphics.DrawString(i, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using brText As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(i, e.Font, brText, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub ComboBox_Unit_LW_Stck_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Unit_LW_Stck.SelectedIndexChanged

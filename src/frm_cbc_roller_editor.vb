@@ -148,6 +148,7 @@ Public Class frm_cbc_roller_editor
     End Sub
 
     Private Sub ComboBox_Usage_DrawItem(sender As Object, e As Windows.Forms.DrawItemEventArgs) Handles ComboBox_Usage.DrawItem
+        If e.Index < 0 Then Exit Sub
         Dim ComboText As String = ComboBox_Usage.Items(e.Index)
         Dim BackColor, ForeColor As Color
 
@@ -157,10 +158,14 @@ Public Class frm_cbc_roller_editor
             e.DrawBackground()
         Else
             BackColor = IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke)
-            e.Graphics.FillRectangle(New SolidBrush(BackColor), e.Bounds)
+            Using oBackBrush As New SolidBrush(BackColor)
+                e.Graphics.FillRectangle(oBackBrush, e.Bounds)
+            End Using
         End If
 
-        e.Graphics.DrawString(ComboText, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using oForeBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(ComboText, e.Font, oForeBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
     End Sub
 
     Private Sub Button_Combo_Usage_Click(sender As Object, e As EventArgs) Handles Button_Combo_Usage.Click

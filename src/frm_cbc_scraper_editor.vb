@@ -167,6 +167,7 @@ Public Class frm_cbc_scraper_editor
                                          ByVal e As System.Windows.Forms.DrawItemEventArgs) _
                                         Handles ComboBox_Usage.DrawItem
 
+        If e.Index < 0 Then Exit Sub
         Dim cmbTest As String = CType(ComboBox_Usage.Items(e.Index), String)
 
         ' Draw the background of the item.
@@ -176,9 +177,13 @@ Public Class frm_cbc_scraper_editor
             ' Rows that are neither hot nor selected get alternating backgrounds: even indexes get
             ' the grey-blue, odd ones WhiteSmoke.
             Dim LiBkGrndColor = CType(IIf(e.Index Mod 2 = 0, Color.FromArgb(225, 228, 232), Color.WhiteSmoke), Color)
-            e.Graphics.FillRectangle(New SolidBrush(LiBkGrndColor), e.Bounds)
+            Using oBackBrush As New SolidBrush(LiBkGrndColor)
+                e.Graphics.FillRectangle(oBackBrush, e.Bounds)
+            End Using
         End If
-        e.Graphics.DrawString(cmbTest, e.Font, New SolidBrush(e.ForeColor), e.Bounds.X, e.Bounds.Y)
+        Using oForeBrush As New SolidBrush(e.ForeColor)
+            e.Graphics.DrawString(cmbTest, e.Font, oForeBrush, e.Bounds.X, e.Bounds.Y)
+        End Using
 
     End Sub
 

@@ -108,6 +108,7 @@ Public Class frm_cbc_settings
     Private Sub ComboBox_Language_DrawItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ComboBox_Language.DrawItem
         ' Mit dem Event wird festgelegt, wie die einzelnen Items in der aufgezogenen Liste des Combos farblich dargestellt werden
 
+        If e.Index < 0 Then Exit Sub
         Dim itemText As String = CStr(ComboBox_Language.Items(e.Index))
         ' Hot or selected rows get the system highlight. Other rows alternate: even rows light
         ' blue-grey, odd rows WhiteSmoke.
