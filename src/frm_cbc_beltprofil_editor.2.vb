@@ -132,13 +132,13 @@ Partial Public Class frm_cbc_beltprofil_editor
 
                 ' Remarks keep line breaks as " | ". They are split into lines here for the text
                 ' box.
-                s3 = Replace(sBP_Editor_Data_Temp(33), " | ", vbCr)
+                s3 = Replace(sBP_Editor_Data_Temp(33), " | ", vbCrLf)
                 TextBox_Bem.Text = s3
             Case Else
                 TextBox_Bez.Text = sBP_Editor_Data_Temp(5)
                 TextBox_Abm.Text = sBP_Editor_Data_Temp(11)
 
-                s3 = Replace(sBP_Editor_Data_Temp(32), " | ", vbCr)
+                s3 = Replace(sBP_Editor_Data_Temp(32), " | ", vbCrLf)
                 TextBox_Bem.Text = s3
         End Select
 

@@ -295,7 +295,7 @@ Partial Public Class frm_cbc_beltprofil_manager
                 CheckBox_FDA.Checked = CBool(sBelt_LongProf(iBelt_LP_Index, 27))
                 CheckBox_Halal.Checked = CBool(sBelt_LongProf(iBelt_LP_Index, 28))
                 Dim sDumm As String
-                sDumm = Replace(sBelt_LongProf(iBelt_LP_Index, 29), " | ", vbCr)
+                sDumm = Replace(sBelt_LongProf(iBelt_LP_Index, 29), " | ", vbCrLf)
                 TextBox_Bem.Text = sDumm
                 bBP_Manager_Lfix = CBool(sBelt_LongProf(iBelt_LP_Index, 30))
                 Dim dAC As Double

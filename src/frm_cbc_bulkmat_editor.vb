@@ -174,7 +174,7 @@ Public Class frm_cbc_bulkmat_editor
         TextBox_Delta_max.Text = Replace(sBulkMatData_BulkMatTemp(9), ",", ".")
 
         'Bemerkungen/Sonstiges (max. 500 Zeichen)
-        sTMP_STR = Replace(sBulkMatData_BulkMatTemp(12), " | ", vbCr)
+        sTMP_STR = Replace(sBulkMatData_BulkMatTemp(12), " | ", vbCrLf)
         ' Remarks are stored on one line with " | " between lines and split back into lines for
         ' editing.
         TextBox_Bem.Text = sTMP_STR

@@ -186,12 +186,12 @@ Partial Public Class frm_cbc_editor_beltdata
             Case Is = "en"
                 TextBox_Bez.Text = sBeltData_BeltsTemp(4)       'Belt name
                 ' Stored text separates lines with " | ", so "a | b" is shown as two lines split
-                ' by vbCr.
-                sTmp2 = Replace(sBeltData_BeltsTemp(18), " | ", vbCr)
+                ' by vbCrLf.
+                sTmp2 = Replace(sBeltData_BeltsTemp(18), " | ", vbCrLf)
                 TextBox_Bem.Text = sTmp2
             Case Else
                 TextBox_Bez.Text = sBeltData_BeltsTemp(3)       'Belt name
-                sTmp2 = Replace(sBeltData_BeltsTemp(17), " | ", vbCr)
+                sTmp2 = Replace(sBeltData_BeltsTemp(17), " | ", vbCrLf)
                 TextBox_Bem.Text = sTmp2
         End Select
         ' belt colors
@@ -269,7 +269,7 @@ Partial Public Class frm_cbc_editor_beltdata
 
         CheckBox_mechVerb.Checked = Not (Val(sBeltData_BeltsTemp(53)) = 0)
 
-        sTmp2 = Replace(sBeltData_BeltsTemp(55), " | ", vbCr)
+        sTmp2 = Replace(sBeltData_BeltsTemp(55), " | ", vbCrLf)
         TextBox_Anno.Text = sTmp2
 
         btn_Cancel.Focus()

@@ -30,9 +30,9 @@ Public Class frm_cbc_projectdescription
         TextBox2.Text = sPDescr(2)
         TextBox3.Text = sPDescr(3)
         TextBox4.Text = sPDescr(4)
-        ' Remarks are stored on one line with " | " as line separator; it becomes vbCr for the
+        ' Remarks are stored on one line with " | " as line separator; it becomes vbCrLf for the
         ' multiline box.
-        sDescr = Replace(sPDescr(5), " | ", vbCr)
+        sDescr = Replace(sPDescr(5), " | ", vbCrLf)
         TextBox5.Text = sDescr
     End Sub
 

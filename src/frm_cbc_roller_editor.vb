@@ -124,7 +124,7 @@ Public Class frm_cbc_roller_editor
 
         ' Remarks are stored on one line with " | " between lines and are split back into lines
         ' for the box.
-        Dim s As String = Replace(sRollers_Editor_Data_Temp(14), " | ", vbCr)
+        Dim s As String = Replace(sRollers_Editor_Data_Temp(14), " | ", vbCrLf)
         TextBox_Bem.Text = s
     End Sub
 

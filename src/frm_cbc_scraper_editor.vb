@@ -121,7 +121,7 @@ Public Class frm_cbc_scraper_editor
         Fill_ComboBox_Usage()
 
         ' Remarks are stored on one line, with " | " marking each line break.
-        sTemp = Replace(sScraper_Editor_Data_Temp(11), " | ", Chr(13))
+        sTemp = Replace(sScraper_Editor_Data_Temp(11), " | ", vbCrLf)
         TextBox_Bem.Text = sTemp
 
         ' 0 means a typed length, 1 ties LS to the belt width and 2 ties it to the conveyor
