@@ -126,4 +126,12 @@ Module Module1
         Return v * 60000 / (CDec(Math.PI) * d)
     End Function
 
+    ''' <summary>
+    ''' Reads a catalogue number with a comma or a dot as decimal separator, independent of the
+    ''' current culture.
+    ''' </summary>
+    Public Function ToCatalogueDecimal(ByVal sValue As String) As Decimal
+        Return Decimal.Parse(Replace(sValue, ",", "."), Globalization.CultureInfo.InvariantCulture)
+    End Function
+
 End Module

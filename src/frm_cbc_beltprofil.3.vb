@@ -963,12 +963,4 @@ Partial Class frm_cbc_beltprofil
 
     End Sub
 
-    ''' <summary>
-    ''' Reads a catalogue number with a comma or a dot as decimal separator, independent of the
-    ''' current culture.
-    ''' </summary>
-    Private Function ToCatalogueDecimal(ByVal sValue As String) As Decimal
-        Return Decimal.Parse(Replace(sValue, ",", "."), Globalization.CultureInfo.InvariantCulture)
-    End Function
-
 End Class

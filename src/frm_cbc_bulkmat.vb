@@ -348,15 +348,15 @@ Public Class frm_cbc_bulkmat
                             ' to Decimal.
                             .Rows.Add(sC_BulkMat(i, 0), sC_BulkMat(i, 1), sC_BulkMat(i, 2), _
                                       sC_BulkMat(i, 3), sC_BulkMat(i, 4), sC_BulkMat(i, 5), _
-                                      CDec(sC_BulkMat(i, 6)), CDec(sC_BulkMat(i, 7)), _
-                                      CDec(sC_BulkMat(i, 8)), CDec(sC_BulkMat(i, 9)), _
+                                      ToCatalogueDecimal(sC_BulkMat(i, 6)), ToCatalogueDecimal(sC_BulkMat(i, 7)), _
+                                      ToCatalogueDecimal(sC_BulkMat(i, 8)), ToCatalogueDecimal(sC_BulkMat(i, 9)), _
                                       sC_BulkMat(i, 12))
 
                         Case Else
                             .Rows.Add(sS_BulkMat(i, 0), sS_BulkMat(i, 1), sS_BulkMat(i, 2), _
                                       sS_BulkMat(i, 3), sS_BulkMat(i, 4), sS_BulkMat(i, 5), _
-                                      CDec(sS_BulkMat(i, 6)), CDec(sS_BulkMat(i, 7)), _
-                                      CDec(sS_BulkMat(i, 8)), CDec(sS_BulkMat(i, 9)), _
+                                      ToCatalogueDecimal(sS_BulkMat(i, 6)), ToCatalogueDecimal(sS_BulkMat(i, 7)), _
+                                      ToCatalogueDecimal(sS_BulkMat(i, 8)), ToCatalogueDecimal(sS_BulkMat(i, 9)), _
                                       sS_BulkMat(i, 12))
 
                     End Select

@@ -93,12 +93,12 @@ Partial Public Class frm_cbc_cargo
                         Case Else
                             sCargoCalc_Cargo_Bez = sC_BulkMat(iBulkMat_Index, 2)
                     End Select
-                    ' CDec parses with the current culture and throws if a cell is not numeric, so
-                    ' columns 6 to 9 must hold numbers in that format.
-                    dCargoCalc_BM_Rho_min = CDec(sC_BulkMat(iBulkMat_Index, 6))
-                    dCargoCalc_BM_Rho_max = CDec(sC_BulkMat(iBulkMat_Index, 7))
-                    dCargoCalc_BM_Beta = CDec(sC_BulkMat(iBulkMat_Index, 8))
-                    dCargoCalc_BM_Delta_max = CDec(sC_BulkMat(iBulkMat_Index, 9))
+                    ' ToCatalogueDecimal reads a comma or a dot as decimal separator and throws if a
+                    ' cell is not numeric, so columns 6 to 9 must hold numbers.
+                    dCargoCalc_BM_Rho_min = ToCatalogueDecimal(sC_BulkMat(iBulkMat_Index, 6))
+                    dCargoCalc_BM_Rho_max = ToCatalogueDecimal(sC_BulkMat(iBulkMat_Index, 7))
+                    dCargoCalc_BM_Beta = ToCatalogueDecimal(sC_BulkMat(iBulkMat_Index, 8))
+                    dCargoCalc_BM_Delta_max = ToCatalogueDecimal(sC_BulkMat(iBulkMat_Index, 9))
                 Case Else
                     sCargoCalc_BM_ID = sS_BulkMat(iBulkMat_Index, 0)
                     Select Case sLanguage
@@ -107,10 +107,10 @@ Partial Public Class frm_cbc_cargo
                         Case Else
                             sCargoCalc_Cargo_Bez = sS_BulkMat(iBulkMat_Index, 2)
                     End Select
-                    dCargoCalc_BM_Rho_min = CDec(sS_BulkMat(iBulkMat_Index, 6))
-                    dCargoCalc_BM_Rho_max = CDec(sS_BulkMat(iBulkMat_Index, 7))
-                    dCargoCalc_BM_Beta = CDec(sS_BulkMat(iBulkMat_Index, 8))
-                    dCargoCalc_BM_Delta_max = CDec(sS_BulkMat(iBulkMat_Index, 9))
+                    dCargoCalc_BM_Rho_min = ToCatalogueDecimal(sS_BulkMat(iBulkMat_Index, 6))
+                    dCargoCalc_BM_Rho_max = ToCatalogueDecimal(sS_BulkMat(iBulkMat_Index, 7))
+                    dCargoCalc_BM_Beta = ToCatalogueDecimal(sS_BulkMat(iBulkMat_Index, 8))
+                    dCargoCalc_BM_Delta_max = ToCatalogueDecimal(sS_BulkMat(iBulkMat_Index, 9))
             End Select
             BM_Cargo_DB_Link_Manager()
         End If

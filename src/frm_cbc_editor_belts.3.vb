@@ -807,32 +807,32 @@ Partial Public Class frm_cbc_editor_belts
             If bShowEntry Then
                 If iBelts_ViewMode = 2 Then
 
-                    ' Fields 9..16 and 23..36 must hold numbers that CDec can parse with the
-                    ' current culture. An empty or non-numeric value throws here and stops the
-                    ' fill with bFillMode still True.
+                    ' Fields 9..16 and 23..36 must hold numbers that ToCatalogueDecimal can parse,
+                    ' with a comma or a dot as decimal separator. An empty or non-numeric value
+                    ' throws here and stops the fill with bFillMode still True.
                     DGV_Belts.Rows.Add(sC_Belts(iC, 0), sC_Belts(iC, 1), sC_Belts(iC, 2), sC_Belts(iC, 3),
                                 sC_Belts(iC, 4), sC_Belts(iC, 5), sC_Belts(iC, 6),
-                                sC_Belts(iC, 7), sC_Belts(iC, 8), CDec(sC_Belts(iC, 9)), CDec(sC_Belts(iC, 10)),
-                                CDec(sC_Belts(iC, 11)), CDec(sC_Belts(iC, 12)), CDec(sC_Belts(iC, 13)),
-                                CDec(sC_Belts(iC, 14)), CDec(sC_Belts(iC, 15)), CDec(sC_Belts(iC, 16)),
+                                sC_Belts(iC, 7), sC_Belts(iC, 8), ToCatalogueDecimal(sC_Belts(iC, 9)), ToCatalogueDecimal(sC_Belts(iC, 10)),
+                                ToCatalogueDecimal(sC_Belts(iC, 11)), ToCatalogueDecimal(sC_Belts(iC, 12)), ToCatalogueDecimal(sC_Belts(iC, 13)),
+                                ToCatalogueDecimal(sC_Belts(iC, 14)), ToCatalogueDecimal(sC_Belts(iC, 15)), ToCatalogueDecimal(sC_Belts(iC, 16)),
                                 sC_Belts(iC, 17), sC_Belts(iC, 18), sC_Belts(iC, 19), sC_Belts(iC, 20),
-                                sC_Belts(iC, 21), sC_Belts(iC, 22), CDec(sC_Belts(iC, 23)), CDec(sC_Belts(iC, 24)),
-                                CDec(sC_Belts(iC, 25)), CDec(sC_Belts(iC, 26)), CDec(sC_Belts(iC, 27)), CDec(sC_Belts(iC, 28)),
-                                CDec(sC_Belts(iC, 29)), CDec(sC_Belts(iC, 30)), CDec(sC_Belts(iC, 31)), CDec(sC_Belts(iC, 32)),
-                                CDec(sC_Belts(iC, 33)), CDec(sC_Belts(iC, 34)), CDec(sC_Belts(iC, 35)), CDec(sC_Belts(iC, 36)),
+                                sC_Belts(iC, 21), sC_Belts(iC, 22), ToCatalogueDecimal(sC_Belts(iC, 23)), ToCatalogueDecimal(sC_Belts(iC, 24)),
+                                ToCatalogueDecimal(sC_Belts(iC, 25)), ToCatalogueDecimal(sC_Belts(iC, 26)), ToCatalogueDecimal(sC_Belts(iC, 27)), ToCatalogueDecimal(sC_Belts(iC, 28)),
+                                ToCatalogueDecimal(sC_Belts(iC, 29)), ToCatalogueDecimal(sC_Belts(iC, 30)), ToCatalogueDecimal(sC_Belts(iC, 31)), ToCatalogueDecimal(sC_Belts(iC, 32)),
+                                ToCatalogueDecimal(sC_Belts(iC, 33)), ToCatalogueDecimal(sC_Belts(iC, 34)), ToCatalogueDecimal(sC_Belts(iC, 35)), ToCatalogueDecimal(sC_Belts(iC, 36)),
                                 sC_Belts(iC, 37), sC_Belts(iC, 38), sC_Belts(iC, 39), sC_Belts(iC, 40), sC_Belts(iC, 41), sC_Belts(iC, 42), sC_Belts(iC, 43), sC_Belts(iC, 44), sC_Belts(iC, 45), sC_Belts(iC, 46),
                                 sC_Belts(iC, 47), sC_Belts(iC, 48), sC_Belts(iC, 49), sC_Belts(iC, 50), sC_Belts(iC, 51), sC_Belts(iC, 52), sC_Belts(iC, 53), sC_Belts(iC, 54), sC_Belts(iC, 55))
                 Else
                     DGV_Belts.Rows.Add(sS_Belts(iC, 0), sS_Belts(iC, 1), sS_Belts(iC, 2), sS_Belts(iC, 3),
                                 sS_Belts(iC, 4), sS_Belts(iC, 5), sS_Belts(iC, 6),
-                                sS_Belts(iC, 7), sS_Belts(iC, 8), CDec(sS_Belts(iC, 9)), CDec(sS_Belts(iC, 10)),
-                                CDec(sS_Belts(iC, 11)), CDec(sS_Belts(iC, 12)), CDec(sS_Belts(iC, 13)),
-                                CDec(sS_Belts(iC, 14)), CDec(sS_Belts(iC, 15)), CDec(sS_Belts(iC, 16)),
+                                sS_Belts(iC, 7), sS_Belts(iC, 8), ToCatalogueDecimal(sS_Belts(iC, 9)), ToCatalogueDecimal(sS_Belts(iC, 10)),
+                                ToCatalogueDecimal(sS_Belts(iC, 11)), ToCatalogueDecimal(sS_Belts(iC, 12)), ToCatalogueDecimal(sS_Belts(iC, 13)),
+                                ToCatalogueDecimal(sS_Belts(iC, 14)), ToCatalogueDecimal(sS_Belts(iC, 15)), ToCatalogueDecimal(sS_Belts(iC, 16)),
                                 sS_Belts(iC, 17), sS_Belts(iC, 18), sS_Belts(iC, 19), sS_Belts(iC, 20),
-                                sS_Belts(iC, 21), sS_Belts(iC, 22), CDec(sS_Belts(iC, 23)), CDec(sS_Belts(iC, 24)),
-                                CDec(sS_Belts(iC, 25)), CDec(sS_Belts(iC, 26)), CDec(sS_Belts(iC, 27)), CDec(sS_Belts(iC, 28)),
-                                CDec(sS_Belts(iC, 29)), CDec(sS_Belts(iC, 30)), CDec(sS_Belts(iC, 31)), CDec(sS_Belts(iC, 32)),
-                                CDec(sS_Belts(iC, 33)), CDec(sS_Belts(iC, 34)), CDec(sS_Belts(iC, 35)), CDec(sS_Belts(iC, 36)),
+                                sS_Belts(iC, 21), sS_Belts(iC, 22), ToCatalogueDecimal(sS_Belts(iC, 23)), ToCatalogueDecimal(sS_Belts(iC, 24)),
+                                ToCatalogueDecimal(sS_Belts(iC, 25)), ToCatalogueDecimal(sS_Belts(iC, 26)), ToCatalogueDecimal(sS_Belts(iC, 27)), ToCatalogueDecimal(sS_Belts(iC, 28)),
+                                ToCatalogueDecimal(sS_Belts(iC, 29)), ToCatalogueDecimal(sS_Belts(iC, 30)), ToCatalogueDecimal(sS_Belts(iC, 31)), ToCatalogueDecimal(sS_Belts(iC, 32)),
+                                ToCatalogueDecimal(sS_Belts(iC, 33)), ToCatalogueDecimal(sS_Belts(iC, 34)), ToCatalogueDecimal(sS_Belts(iC, 35)), ToCatalogueDecimal(sS_Belts(iC, 36)),
                                 sS_Belts(iC, 37), sS_Belts(iC, 38), sS_Belts(iC, 39), sS_Belts(iC, 40), sS_Belts(iC, 41), sS_Belts(iC, 42), sS_Belts(iC, 43), sS_Belts(iC, 44), sS_Belts(iC, 45), sS_Belts(iC, 46),
                                 sS_Belts(iC, 47), sS_Belts(iC, 48), sS_Belts(iC, 49), sS_Belts(iC, 50), sS_Belts(iC, 51), sS_Belts(iC, 52), sS_Belts(iC, 53), sS_Belts(iC, 54), sS_Belts(iC, 55))
                 End If
