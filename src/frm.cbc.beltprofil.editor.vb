@@ -186,9 +186,8 @@ Partial Public Class frm_cbc_beltprofil_editor
         With Me.TextBox_B
             Select Case Asc(e.KeyChar)
                 ' Comma and period both add "." and the typed key itself is always suppressed, so
-                ' a comma never reaches the box. AppendText puts the period at the end of the text
-                ' and moves the caret there, wherever the caret was. An empty box gets "0."
-                ' instead.
+                ' a comma never reaches the box. The period goes in at the caret, replacing any
+                ' selected text. An empty box gets "0." instead.
                 Case 44, 46
                     strText = .Text
                     ' Once a period is present, any further comma or period is dropped.
@@ -198,7 +197,7 @@ Partial Public Class frm_cbc_beltprofil_editor
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48 ' is "0"
@@ -264,7 +263,7 @@ Partial Public Class frm_cbc_beltprofil_editor
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48 ' is "0"
@@ -317,7 +316,7 @@ Partial Public Class frm_cbc_beltprofil_editor
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48 ' is "0"
@@ -370,7 +369,7 @@ Partial Public Class frm_cbc_beltprofil_editor
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48 ' is "0"
@@ -423,7 +422,7 @@ Partial Public Class frm_cbc_beltprofil_editor
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48 ' is "0"
@@ -476,7 +475,7 @@ Partial Public Class frm_cbc_beltprofil_editor
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48 ' is "0"
@@ -529,7 +528,7 @@ Partial Public Class frm_cbc_beltprofil_editor
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48 ' is "0"
@@ -582,7 +581,7 @@ Partial Public Class frm_cbc_beltprofil_editor
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48 ' is "0"
@@ -635,7 +634,7 @@ Partial Public Class frm_cbc_beltprofil_editor
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48 ' is "0"
@@ -688,7 +687,7 @@ Partial Public Class frm_cbc_beltprofil_editor
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48 ' is "0"

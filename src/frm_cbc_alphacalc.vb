@@ -529,9 +529,8 @@ Public Class frm_cbc_alphacalc
 
         With MyTextbox
             Select Case Asc(e.KeyChar)
-                ' Comma and dot both become ".", so Val in Berechnung can read it. AppendText
-                ' always adds the point at the end, whatever the caret position: caret inside
-                ' "123" still gives "123.".
+                ' Comma and dot both become ".", so Val in Berechnung can read it. The point goes
+                ' in at the caret: caret after "1" in "123" gives "1.23".
                 Case 44, 46 'Komma und Punkt
                     strData = .Text
                     If strData.IndexOf(".") > -1 Then 'Only one
@@ -542,7 +541,7 @@ Public Class frm_cbc_alphacalc
                         .AppendText("0" & ".")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48 'Zero
@@ -616,7 +615,7 @@ Public Class frm_cbc_alphacalc
                         .AppendText("0" & ".")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48 'Zero
@@ -682,7 +681,7 @@ Public Class frm_cbc_alphacalc
                         .AppendText("0" & ".")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48 'Zero
@@ -748,7 +747,7 @@ Public Class frm_cbc_alphacalc
                         .AppendText("0" & ".")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48 'Zero
@@ -815,7 +814,7 @@ Public Class frm_cbc_alphacalc
                         .AppendText("0" & ".")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48 'Zero

@@ -104,8 +104,8 @@ Partial Public Class frm_cbc_belt
             Dim sText As String
 
             Select Case Asc(e.KeyChar)
-                ' Both comma and period produce a period, appended at the end of the text; the
-                ' typed key itself is swallowed.
+                ' Both comma and period produce a period, inserted at the caret; the typed key
+                ' itself is swallowed.
                 Case 44, 46
                     sText = .Text
                     ' A second separator is rejected, so the text holds at most one point.
@@ -117,7 +117,7 @@ Partial Public Class frm_cbc_belt
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -181,7 +181,7 @@ Partial Public Class frm_cbc_belt
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -236,7 +236,7 @@ Partial Public Class frm_cbc_belt
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -291,7 +291,7 @@ Partial Public Class frm_cbc_belt
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -346,7 +346,7 @@ Partial Public Class frm_cbc_belt
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -455,7 +455,7 @@ Partial Public Class frm_cbc_belt
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If

@@ -32,8 +32,8 @@ Partial Public Class frm_cbc_beltprofil_editor
         Dim tmpStr As String
         With Me.TextBox_P
             Select Case (Asc(e.KeyChar))
-                ' Both comma and period append "." at the end of the text and the typed key is
-                ' dropped, so typing never puts a comma in the box.
+                ' Both comma and period insert "." at the caret and the typed key is dropped, so
+                ' typing never puts a comma in the box.
                 Case 44, 46
                     tmpStr = .Text
                     ' Only one decimal point is allowed.
@@ -47,7 +47,7 @@ Partial Public Class frm_cbc_beltprofil_editor
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -101,7 +101,7 @@ Partial Public Class frm_cbc_beltprofil_editor
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48

@@ -27,7 +27,7 @@ Partial Public Class frm_cbc_beltprofil_editor
                 Exit Sub
             End If
 
-            ' Both "," and "." append a "." at the end of the text, wherever the caret is. The
+            ' Both "," and "." insert a "." at the caret, replacing any selected text. The
             ' pressed key itself is suppressed, so the field only ever holds a point. An empty
             ' field gets "0." so the value never starts with the separator.
             If s1.Length = 0 Then
@@ -35,7 +35,7 @@ Partial Public Class frm_cbc_beltprofil_editor
                 tb.AppendText("0.")
                 e.Handled = True
             Else
-                tb.AppendText(".")
+                tb.SelectedText = "."
                 e.Handled = True
             End If
 
@@ -188,7 +188,7 @@ Partial Public Class frm_cbc_beltprofil_editor
                 tb.AppendText("0.")
                 e.Handled = True
             Else
-                tb.AppendText(".")
+                tb.SelectedText = "."
                 e.Handled = True
             End If
 
@@ -322,7 +322,7 @@ Partial Public Class frm_cbc_beltprofil_editor
                 tb.AppendText("0.")
                 e.Handled = True
             Else
-                tb.AppendText(".")
+                tb.SelectedText = "."
                 e.Handled = True
             End If
 
@@ -696,7 +696,7 @@ Err_CONTROL:
                 tb.AppendText("0.")
                 e.Handled = True
             Else
-                tb.AppendText(".")
+                tb.SelectedText = "."
                 e.Handled = True
             End If
 
@@ -787,7 +787,7 @@ Err_CONTROL:
                 tb.AppendText("0.")
                 e.Handled = True
             Else
-                tb.AppendText(".")
+                tb.SelectedText = "."
                 e.Handled = True
             End If
 
@@ -878,7 +878,7 @@ Err_CONTROL:
                 tb.AppendText("0.")
                 e.Handled = True
             Else
-                tb.AppendText(".")
+                tb.SelectedText = "."
                 e.Handled = True
             End If
 

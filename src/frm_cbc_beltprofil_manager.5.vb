@@ -63,8 +63,8 @@ Partial Public Class frm_cbc_beltprofil_manager
         With Me.TextBox_kgm
             eingabe = Asc(e.KeyChar)
             Select Case eingabe
-                ' The typed character is always swallowed and a "." appended instead, so a ","
-                ' never reaches the text. The point goes to the end of the text, not to the caret.
+                ' The typed character is always swallowed and a "." inserted instead, so a ","
+                ' never reaches the text. The point goes in at the caret.
                 Case (Asc(".")), (Asc(","))
                     txt = .Text
                     ' A second point is refused, so the text holds at most one ".".
@@ -77,7 +77,7 @@ Partial Public Class frm_cbc_beltprofil_manager
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -153,7 +153,7 @@ Partial Public Class frm_cbc_beltprofil_manager
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -217,7 +217,7 @@ Partial Public Class frm_cbc_beltprofil_manager
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -280,7 +280,7 @@ Partial Public Class frm_cbc_beltprofil_manager
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -343,7 +343,7 @@ Partial Public Class frm_cbc_beltprofil_manager
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -407,7 +407,7 @@ Partial Public Class frm_cbc_beltprofil_manager
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -471,7 +471,7 @@ Partial Public Class frm_cbc_beltprofil_manager
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -578,7 +578,7 @@ Partial Public Class frm_cbc_beltprofil_manager
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If

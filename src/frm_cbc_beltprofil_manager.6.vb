@@ -521,7 +521,7 @@ Partial Public Class frm_cbc_beltprofil_manager
                         TextBox_B.AppendText("0.")
                         e.Handled = True
                     Else
-                        TextBox_B.AppendText(".")
+                        TextBox_B.SelectedText = "."
                         e.Handled = True
                     End If
 

@@ -28,7 +28,7 @@ Partial Public Class frm_cbc_beltprofil_manager
     Private Sub TextBox_H_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_H.KeyPress
         Select Case Asc(e.KeyChar)
             ' Comma and period both insert ".", so the text stays in the format Val parses on any
-            ' keyboard layout. AppendText always adds at the end, not at the caret.
+            ' keyboard layout. The point goes in at the caret.
             Case 44, 46
                 With Me.TextBox_H
                     Dim p_str As String
@@ -40,7 +40,7 @@ Partial Public Class frm_cbc_beltprofil_manager
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 End With
@@ -95,7 +95,7 @@ Partial Public Class frm_cbc_beltprofil_manager
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 End With
@@ -154,7 +154,7 @@ Partial Public Class frm_cbc_beltprofil_manager
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 End With
@@ -201,7 +201,7 @@ Partial Public Class frm_cbc_beltprofil_manager
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 End With
@@ -248,7 +248,7 @@ Partial Public Class frm_cbc_beltprofil_manager
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 End With
@@ -295,7 +295,7 @@ Partial Public Class frm_cbc_beltprofil_manager
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 End With

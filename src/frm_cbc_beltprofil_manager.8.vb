@@ -263,8 +263,8 @@ Partial Public Class frm_cbc_beltprofil_manager
             Select Case Asc(e.KeyChar)
 
                 ' Both comma (44) and period (46) insert a period, and only one is allowed. An
-                ' empty box gets "0." instead. AppendText adds at the end of the text, not at the
-                ' caret, and the key itself is always swallowed.
+                ' empty box gets "0." instead. The period goes in at the caret, and the key itself
+                ' is always swallowed.
                 Case 44, 46
                     strText = .Text
                     If strText.IndexOf(".") > -1 Then
@@ -273,7 +273,7 @@ Partial Public Class frm_cbc_beltprofil_manager
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
 

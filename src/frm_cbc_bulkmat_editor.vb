@@ -261,8 +261,8 @@ Public Class frm_cbc_bulkmat_editor
 
             Dim sDec As String
             ' Only digits, backspace and one decimal point are accepted, which also rules out a
-            ' minus sign. A typed comma or point is appended as "."; in an empty box it becomes
-            ' "0.", and a second one is dropped.
+            ' minus sign. A typed comma or point is inserted as "." at the caret; in an empty box
+            ' it becomes "0.", and a second one is dropped.
             Select Case Asc(e.KeyChar)
                 Case 44, 46
                     sDec = .Text
@@ -273,7 +273,7 @@ Public Class frm_cbc_bulkmat_editor
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -336,7 +336,7 @@ Public Class frm_cbc_bulkmat_editor
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -393,7 +393,7 @@ Public Class frm_cbc_bulkmat_editor
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -450,7 +450,7 @@ Public Class frm_cbc_bulkmat_editor
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If

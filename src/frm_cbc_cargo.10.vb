@@ -131,8 +131,8 @@ Partial Public Class frm_cbc_cargo
     ''' </summary>
     Private Sub TextBox_Alpha_max_KeyPress(sender As Object, e As KeyPressEventArgs) Handles TextBox_Alpha_max.KeyPress
         With TextBox_Alpha_max
-            ' Comma and period both become a period, and it is appended at the end of the text
-            ' whatever the caret position. Only one period is ever allowed, and on an empty box
+            ' Comma and period both become a period, and it is inserted at the caret. Only one
+            ' period is ever allowed, and on an empty box
             ' "0." is written instead.
             Select Case Asc(e.KeyChar)
                 Case 44, 46
@@ -144,7 +144,7 @@ Partial Public Class frm_cbc_cargo
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -250,7 +250,7 @@ Partial Public Class frm_cbc_cargo
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -302,7 +302,7 @@ Partial Public Class frm_cbc_cargo
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -350,7 +350,7 @@ Partial Public Class frm_cbc_cargo
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -398,7 +398,7 @@ Partial Public Class frm_cbc_cargo
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -446,7 +446,7 @@ Partial Public Class frm_cbc_cargo
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -494,7 +494,7 @@ Partial Public Class frm_cbc_cargo
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -542,7 +542,7 @@ Partial Public Class frm_cbc_cargo
                             .AppendText("0.")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If

@@ -15,9 +15,8 @@ Partial Public Class frm_cbc_cargo
         Dim KeyCheck As Integer : KeyCheck = Asc(e.KeyChar)
         Dim sKeyCheck As String
 
-        ' A comma is never inserted: either separator key appends a period, so the field only
-        ' holds "." as decimal mark. The period always lands at the end of the text, whatever the
-        ' caret position.
+        ' A comma is never inserted: either separator key inserts a period, so the field only
+        ' holds "." as decimal mark. The period goes in at the caret.
         If KeyCheck = 44 Or KeyCheck = 46 Then ' "," or "." 
             'Test on Text in Textbox and word 	'False
             sKeyCheck = MastTextBox.Text  ' cast to string
@@ -32,7 +31,7 @@ Partial Public Class frm_cbc_cargo
                     MastTextBox.AppendText("0.")
                     e.Handled = True
                 Else
-                    MastTextBox.AppendText(".")
+                    MastTextBox.SelectedText = "."
                     e.Handled = True
                 End If
             End If
@@ -99,7 +98,7 @@ Partial Public Class frm_cbc_cargo
                     MastTextBox.AppendText("0.")
                     e.Handled = True
                 Else
-                    MastTextBox.AppendText(".")
+                    MastTextBox.SelectedText = "."
                     e.Handled = True
                 End If
             End If
@@ -368,7 +367,7 @@ Partial Public Class frm_cbc_cargo
                     MastTextBox.AppendText("0.")
                     e.Handled = True
                 Else
-                    MastTextBox.AppendText(".")
+                    MastTextBox.SelectedText = "."
                     e.Handled = True
                 End If
             End If
@@ -425,7 +424,7 @@ Partial Public Class frm_cbc_cargo
                     MastTextBox.AppendText("0.")
                     e.Handled = True
                 Else
-                    MastTextBox.AppendText(".")
+                    MastTextBox.SelectedText = "."
                     e.Handled = True
                 End If
             End If

@@ -286,7 +286,7 @@ cargo_blockexit:
         ' Any other key, including control characters such as Ctrl+V, is swallowed.
         Select Case Asc(e.KeyChar)
             ' Comma and period both become "." because Val reads only a period. The separator is
-            ' appended at the end of the text whatever the caret position, a second one is
+            ' inserted at the caret, a second one is
             ' rejected, and an empty box gets "0." instead.
             Case 44, 46
                 Dim q As String = TextBox_Punkt.Text
@@ -297,7 +297,7 @@ cargo_blockexit:
                         TextBox_Punkt.AppendText("0.")
                         e.Handled = True
                     Else
-                        TextBox_Punkt.AppendText(".")
+                        TextBox_Punkt.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -365,7 +365,7 @@ cargo_blockexit:
                         TextBox_Punkt.AppendText("0.")
                         e.Handled = True
                     Else
-                        TextBox_Punkt.AppendText(".")
+                        TextBox_Punkt.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -430,7 +430,7 @@ cargo_blockexit:
                         TextBox_Punkt.AppendText("0.")
                         e.Handled = True
                     Else
-                        TextBox_Punkt.AppendText(".")
+                        TextBox_Punkt.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -501,7 +501,7 @@ cargo_blockexit:
                         TextBox_Punkt.AppendText("0.")
                         e.Handled = True
                     Else
-                        TextBox_Punkt.AppendText(".")
+                        TextBox_Punkt.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -609,7 +609,7 @@ cargo_blockexit:
                         TextBox_Punkt.AppendText("0.")
                         e.Handled = True
                     Else
-                        TextBox_Punkt.AppendText(".")
+                        TextBox_Punkt.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -711,7 +711,7 @@ cargo_blockexit:
                         TextBox_Punkt.AppendText("0.")
                         e.Handled = True
                     Else
-                        TextBox_Punkt.AppendText(".")
+                        TextBox_Punkt.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -776,7 +776,7 @@ cargo_blockexit:
                         TextBox_Punkt.AppendText("0.")
                         e.Handled = True
                     Else
-                        TextBox_Punkt.AppendText(".")
+                        TextBox_Punkt.SelectedText = "."
                         e.Handled = True
                     End If
                 End If

@@ -41,7 +41,7 @@ Partial Public Class frm_cbc_cargo
         Dim tb1 As System.Windows.Forms.TextBox
         Dim strtemp1 As String
         tb1 = Me.TextBox_GC_w
-        ' Comma and point both insert a single point at the end of the text, and the typed key
+        ' Comma and point both insert a single point at the caret, and the typed key
         ' itself is suppressed. A second separator is refused, and an empty box gets "0.".
         Select Case Asc(e.KeyChar)
             Case 44, 46
@@ -52,7 +52,7 @@ Partial Public Class frm_cbc_cargo
                     tb1.AppendText("0.")
                     e.Handled = True
                 Else
-                    tb1.AppendText(".")
+                    tb1.SelectedText = "."
                     e.Handled = True
                 End If
             Case 48
@@ -110,7 +110,7 @@ Partial Public Class frm_cbc_cargo
                     tb1.AppendText("0.")
                     e.Handled = True
                 Else
-                    tb1.AppendText(".")
+                    tb1.SelectedText = "."
                     e.Handled = True
                 End If
             Case 48
@@ -165,7 +165,7 @@ Partial Public Class frm_cbc_cargo
                     tb1.AppendText("0.")
                     e.Handled = True
                 Else
-                    tb1.AppendText(".")
+                    tb1.SelectedText = "."
                     e.Handled = True
                 End If
             Case 48
@@ -238,7 +238,7 @@ Partial Public Class frm_cbc_cargo
                     tb1.AppendText("0.")
                     e.Handled = True
                 Else
-                    tb1.AppendText(".")
+                    tb1.SelectedText = "."
                     e.Handled = True
                 End If
             Case 48
@@ -293,7 +293,7 @@ Partial Public Class frm_cbc_cargo
                     tb1.AppendText("0.")
                     e.Handled = True
                 Else
-                    tb1.AppendText(".")
+                    tb1.SelectedText = "."
                     e.Handled = True
                 End If
             Case 48

@@ -331,7 +331,7 @@ Partial Public Class frm_cbc_design
                 Case 44, 46 'KOMMA
                     Dim str As String
                     str = .Text
-                    ' AppendText always adds at the end of the text, not at the caret. On empty
+                    ' The separator goes in at the caret. On empty
                     ' text the separator becomes "0.", so typing "," then "5" gives "0.5".
                     If str.IndexOf(".") > -1 Then
                         e.Handled = True
@@ -341,7 +341,7 @@ Partial Public Class frm_cbc_design
                             .AppendText("0" & ".")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -413,7 +413,7 @@ Partial Public Class frm_cbc_design
                             .AppendText("0" & ".")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -490,7 +490,7 @@ Partial Public Class frm_cbc_design
                             .AppendText("0" & ".")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -554,7 +554,7 @@ Partial Public Class frm_cbc_design
                             .AppendText("0" & ".")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -618,7 +618,7 @@ Partial Public Class frm_cbc_design
                             .AppendText("0" & ".")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -682,7 +682,7 @@ Partial Public Class frm_cbc_design
                             .AppendText("0" & ".")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -746,7 +746,7 @@ Partial Public Class frm_cbc_design
                             .AppendText("0" & ".")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -811,7 +811,7 @@ Partial Public Class frm_cbc_design
                             .AppendText("0" & ".")
                             e.Handled = True
                         Else
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If

@@ -6,8 +6,8 @@ Partial Public Class frm_cbc_design
     Private Sub TextBox_Stck_pro_Stausperre_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox_Stck_pro_Stausperre.KeyPress
         Dim myS As String
         Dim myTB As TextBox = Me.TextBox_Stck_pro_Stausperre
-        ' Comma and period both end up as one period appended at the end of the text, whatever the
-        ' caret position. An empty box gets "0." instead. The key itself is always swallowed.
+        ' Comma and period both end up as one period inserted at the caret. An empty box gets
+        ' "0." instead. The key itself is always swallowed.
         Select Case Asc(e.KeyChar)
             Case 44, 46
                 myS = myTB.Text
@@ -18,7 +18,7 @@ Partial Public Class frm_cbc_design
                         myTB.AppendText("0.")
                         e.Handled = True
                     Else
-                        myTB.AppendText(".")
+                        myTB.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -84,7 +84,7 @@ Partial Public Class frm_cbc_design
                         myTB.AppendText("0.")
                         e.Handled = True
                     Else
-                        myTB.AppendText(".")
+                        myTB.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -141,7 +141,7 @@ Partial Public Class frm_cbc_design
                         myTB.AppendText("0.")
                         e.Handled = True
                     Else
-                        myTB.AppendText(".")
+                        myTB.SelectedText = "."
                         e.Handled = True
                     End If
                 End If

@@ -373,7 +373,7 @@ Eingabefehler:
     End Sub
 
     ''' <summary>
-    ''' Comma (44) and point (46) both add a point at the end of the text, at most once. A second
+    ''' Comma (44) and point (46) both add a point at the caret, at most once. A second
     ''' "0" is refused only when the text is exactly "0". Backspace (8) and digits pass. Every other
     ''' key is filtered, including the minus sign.
     ''' </summary>
@@ -390,7 +390,7 @@ Eingabefehler:
                         .AppendText("0.") : e.Handled = True
                     Else
                         'When numeric value is in textbox and "." or "," is keyed then only a point is being added
-                        .AppendText(".") : e.Handled = True
+                        .SelectedText = "." : e.Handled = True
                     End If
                 Case 48 '"0"
                     If .Text.IndexOf("0") = 0 And .Text.Length = 1 Then e.Handled = True

@@ -14,8 +14,7 @@ Partial Public Class frm_cbc_drive
         MeinChar = Asc(e.KeyChar)
         Select Case MeinChar
             ' Comma and point are both accepted, but the typed key is swallowed and a point is
-            ' written instead. AppendText ignores the caret, so the point always lands at the end
-            ' of the text.
+            ' written instead at the caret.
             Case 44, 46
                 sInput = meineBox.Text
                 ' Only one decimal point is allowed.
@@ -27,7 +26,7 @@ Partial Public Class frm_cbc_drive
                         meineBox.AppendText("0.")
                         e.Handled = True
                     Else
-                        meineBox.AppendText(".")
+                        meineBox.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -108,7 +107,7 @@ Partial Public Class frm_cbc_drive
                         meineBox.AppendText("0.")
                         e.Handled = True
                     Else
-                        meineBox.AppendText(".")
+                        meineBox.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -173,7 +172,7 @@ Partial Public Class frm_cbc_drive
                         meineBox.AppendText("0.")
                         e.Handled = True
                     Else
-                        meineBox.AppendText(".")
+                        meineBox.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -344,7 +343,7 @@ Partial Public Class frm_cbc_drive
                         meineBox.AppendText("0.")
                         e.Handled = True
                     Else
-                        meineBox.AppendText(".")
+                        meineBox.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -414,7 +413,7 @@ Partial Public Class frm_cbc_drive
                         meineBox.AppendText("0.")
                         e.Handled = True
                     Else
-                        meineBox.AppendText(".")
+                        meineBox.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -478,7 +477,7 @@ Partial Public Class frm_cbc_drive
                         meineBox.AppendText("0.")
                         e.Handled = True
                     Else
-                        meineBox.AppendText(".")
+                        meineBox.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -542,7 +541,7 @@ Partial Public Class frm_cbc_drive
                         meineBox.AppendText("0.")
                         e.Handled = True
                     Else
-                        meineBox.AppendText(".")
+                        meineBox.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -606,7 +605,7 @@ Partial Public Class frm_cbc_drive
                         meineBox.AppendText("0.")
                         e.Handled = True
                     Else
-                        meineBox.AppendText(".")
+                        meineBox.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -674,7 +673,7 @@ Partial Public Class frm_cbc_drive
                         meineBox.AppendText("0.")
                         e.Handled = True
                     Else
-                        meineBox.AppendText(".")
+                        meineBox.SelectedText = "."
                         e.Handled = True
                     End If
                 End If
@@ -738,7 +737,7 @@ Partial Public Class frm_cbc_drive
                         meineBox.AppendText("0.")
                         e.Handled = True
                     Else
-                        meineBox.AppendText(".")
+                        meineBox.SelectedText = "."
                         e.Handled = True
                     End If
                 End If

@@ -164,8 +164,8 @@ Partial Public Class frm_cbc_editor_beltdata
             Dim tmp As String
 
             Select Case Asc(e.KeyChar)
-                ' Comma and point both append a point at the end of the text, wherever the caret
-                ' is. A second separator is dropped, an empty field gets "0.", and the typed key
+                ' Comma and point both insert a point at the caret. A second separator is dropped,
+                ' an empty field gets "0.", and the typed key
                 ' itself is always swallowed.
                 Case 44, 46 'recognose komma und punkt
                     tmp = .Text
@@ -175,7 +175,7 @@ Partial Public Class frm_cbc_editor_beltdata
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If 'of tmp.IndexOf(".")
                 Case 48 ' 0 nur eine null am Anfang.
@@ -239,7 +239,7 @@ Partial Public Class frm_cbc_editor_beltdata
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If 'of tmp.IndexOf(".")
                 Case 48 ' 0 nur eine null am Anfang.
@@ -291,7 +291,7 @@ Partial Public Class frm_cbc_editor_beltdata
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If 'of tmp.IndexOf(".")
                 Case 48 ' 0 nur eine null am Anfang.
@@ -345,7 +345,7 @@ Partial Public Class frm_cbc_editor_beltdata
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If 'of tmp.IndexOf(".")
                 Case 48 ' 0 nur eine null am Anfang.
@@ -398,7 +398,7 @@ Partial Public Class frm_cbc_editor_beltdata
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If 'of tmp.IndexOf(".")
                 Case 48 ' 0 nur eine null am Anfang.
@@ -451,7 +451,7 @@ Partial Public Class frm_cbc_editor_beltdata
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If 'of tmp.IndexOf(".")
                 Case 48 ' 0 nur eine null am Anfang.
@@ -536,7 +536,7 @@ Partial Public Class frm_cbc_editor_beltdata
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If 'of tmp.IndexOf(".")
                 Case 48 ' 0 nur eine null am Anfang.
@@ -615,7 +615,7 @@ Partial Public Class frm_cbc_editor_beltdata
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If 'of tmp.IndexOf(".")
                 Case 48 ' 0 nur eine null am Anfang.

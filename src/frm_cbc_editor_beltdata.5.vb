@@ -134,7 +134,7 @@ Partial Public Class frm_cbc_editor_beltdata
                             e.Handled = True
                         Else
                             ' ### sonst
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -196,7 +196,7 @@ Partial Public Class frm_cbc_editor_beltdata
                             e.Handled = True
                         Else
                             ' ### sonst
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -258,7 +258,7 @@ Partial Public Class frm_cbc_editor_beltdata
                             e.Handled = True
                         Else
                             ' ### sonst
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -320,7 +320,7 @@ Partial Public Class frm_cbc_editor_beltdata
                             e.Handled = True
                         Else
                             ' ### sonst
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -382,7 +382,7 @@ Partial Public Class frm_cbc_editor_beltdata
                             e.Handled = True
                         Else
                             ' ### sonst
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -444,7 +444,7 @@ Partial Public Class frm_cbc_editor_beltdata
                             e.Handled = True
                         Else
                             ' ### sonst
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -506,7 +506,7 @@ Partial Public Class frm_cbc_editor_beltdata
                             e.Handled = True
                         Else
                             ' ### sonst
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -568,7 +568,7 @@ Partial Public Class frm_cbc_editor_beltdata
                             e.Handled = True
                         Else
                             ' ### sonst
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -630,7 +630,7 @@ Partial Public Class frm_cbc_editor_beltdata
                             e.Handled = True
                         Else
                             ' ### sonst
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -692,7 +692,7 @@ Partial Public Class frm_cbc_editor_beltdata
                             e.Handled = True
                         Else
                             ' ### sonst
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -754,7 +754,7 @@ Partial Public Class frm_cbc_editor_beltdata
                             e.Handled = True
                         Else
                             ' ### sonst
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If
@@ -816,7 +816,7 @@ Partial Public Class frm_cbc_editor_beltdata
                             e.Handled = True
                         Else
                             ' ### sonst
-                            .AppendText(".")
+                            .SelectedText = "."
                             e.Handled = True
                         End If
                     End If

@@ -39,7 +39,7 @@ Partial Public Class frm_cbc_editor_beltdata
         Dim retour As String
         tbx = TextBox_MKS_Radius
         Select Case Asc(e.KeyChar)
-            ' Either separator key appends a dot at the end. Handled keeps the typed key from
+            ' Either separator key inserts a dot at the caret. Handled keeps the typed key from
             ' being added too. An empty field becomes "0.".
             Case 44, 46 'keychar . or ,
                 retour = tbx.Text
@@ -51,7 +51,7 @@ Partial Public Class frm_cbc_editor_beltdata
                     tbx.AppendText("0" & ".")
                     e.Handled = True
                 Else
-                    tbx.AppendText(".")
+                    tbx.SelectedText = "."
                     e.Handled = True
                 End If
             Case 48 '0

@@ -357,7 +357,7 @@ Public Class frm_cbc_scraper_editor
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -406,7 +406,7 @@ Public Class frm_cbc_scraper_editor
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -450,7 +450,7 @@ Public Class frm_cbc_scraper_editor
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
@@ -494,7 +494,7 @@ Public Class frm_cbc_scraper_editor
                         .AppendText("0.")
                         e.Handled = True
                     Else
-                        .AppendText(".")
+                        .SelectedText = "."
                         e.Handled = True
                     End If
                 Case 48
