@@ -281,7 +281,9 @@ Partial Public Class frm_cbc_cargo
         myPen.Dispose()
         Bearbeitungsflaeche.Dispose()
 
+        Dim oldImage As Image = PictureBox1.Image
         PictureBox1.Image = myBitmap
+        If oldImage IsNot Nothing Then oldImage.Dispose()
     End Sub
 
 End Class
