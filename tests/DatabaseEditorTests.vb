@@ -99,6 +99,16 @@ Public Class DatabaseEditorTests
         Dim frmLP As New frm_cbc_beltprofil
         frmLP.Show()
         Assert.Equal(2, frmLP.DGV_BeltProfiles.RowCount)
+        ' Catalogue numbers keep their decimal comma under a culture that writes a point.
+        Dim oCulture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Try
+            Dim frmEn As New frm_cbc_beltprofil
+            frmEn.Show()
+            Assert.Equal(0.12D, frmEn.DGV_BeltProfiles.Rows(0).Cells("kg_m").Value)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = oCulture
+        End Try
     End Sub
 
     <Fact>

@@ -101,6 +101,9 @@ Public Class ProjectFileTests
         sPDescr(5) = ""
         frm.CBC_Load(sFile)
         Assert.Equal({"T0", "T1", "T2", "T3", "T4", "Zeile 1 | Zeile 2"}, sPDescr.Take(6))
+        Dim frmReopened As New frm_cbc_projectdescription
+        Click(frmReopened, "frm_cbc_projectdescription_Load")
+        Assert.Equal(frmPD.TextBox5.Text, frmReopened.TextBox5.Text)
     End Sub
 
     <Fact>

@@ -129,6 +129,10 @@ Public Class StepsBeltDriveRollersTests
     Public Sub Drive_drum_of_100_mm_at_191_per_minute_runs_at_1_m_per_s()
         Dim frm As frm_cbc_drive = Global.telrato.My.MyProject.Forms.frm_cbc_drive
         frm.Show()
+        ' A point typed inside a number goes in at the caret.
+        frm.TextBox_BetaAT.Text = "1805" : frm.TextBox_BetaAT.Select(3, 0)
+        Invoke(frm, "TextBox_BetaAT_KeyPress", frm.TextBox_BetaAT, New KeyPressEventArgs("."c))
+        Assert.Equal("180.5", frm.TextBox_BetaAT.Text)
         frm.TextBox_dAT.Text = "100" : frm.TextBox_BetaAT.Text = "180" : frm.TextBox_nM.Text = "191" : frm.TextBox_Eta.Text = "0.9"
         frm.TextBox_MyAT_CBC.Text = "0.35" : frm.TextBox_pzul_CBC.Text = "0.015"
         Click(frm, "btn_Accept_Click")
@@ -166,6 +170,7 @@ Public Class StepsBeltDriveRollersTests
         bCBC_Drive_Visited = True : dCBC_Drive_dAT = 100 : dCBC_Drive_BetaAT = 180 : dCBC_Drive_MyAT_CBC = 0.35 : dCBC_Drive_pzul_CBC = 0.015
         dCBC_Drive_Eta = 0.9 : dCBC_Drive_i = 1 : dCBC_Drive_v = 1
         bCBC_Rollers_Visited = True : bCBC_Rollers_AT_ST = False : dCBC_Rollers_BetaST = 45 : dCBC_Rollers_mGR = 13
+        dCBC_Design_TR_Abstand_OT = 1000
         ' The rollers form's working copy says the drive drum is the tension drum; the advice follows the project.
         bRollers_AT_ST = True
         Invoke(frmMain, "Show_ShortInfos")
@@ -173,6 +178,8 @@ Public Class StepsBeltDriveRollersTests
         ' motor 318.41 N * 1 m/s / 0.9 = 0.35 kW, so 0.37 kW; 25 kg/m at 1 m/s = 1500 kg/min.
         Dim sResult = (From r As DataGridViewRow In frmMain.DGV_Results.Rows Select CStr(r.Cells("Result").Value)).ToArray
         Assert.Equal({"0,37", "318.41", "477.38", "1500"}, {sResult(2), sResult(5), sResult(7), sResult.Last})
+        ' Sag of the carrying run, empty, at 1000 mm roller pitch: 1000² * 0.55 kg/m / 800 / 477.38 N.
+        Assert.Equal(1.44D, Math.Round(dCBC_Main_yB_F1_ohne_Gut, 2))
         Assert.Contains(frmMain.DGV_Advice.Rows.Cast(Of DataGridViewRow), Function(r) CStr(r.Cells("Advice").Value).Contains("(45 °)"))
     End Sub
 

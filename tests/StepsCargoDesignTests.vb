@@ -79,8 +79,17 @@ Public Class StepsCargoDesignTests
         frm.TextBox_H1.Text = "0" : frm.TextBox_H2.Text = "1000" : frm.TextBox_LT.Text = "5000"
         Click(frm, "Button_Calc_Click")
         Assert.Equal(11.537D, Math.Round(dAlphaCalc_Alpha, 3))
+        ' Accept takes an edit made after the last calculation.
+        frm.TextBox_LT.Text = "2000"
         Click(frm, "Button_Accept_Click")
         Assert.True(bAlphaCalc_Apply)
+        Assert.Equal(30D, Math.Round(dAlphaCalc_Alpha, 3))
+        ' Closed by the window itself, the dialog counts as cancelled.
+        bAlphaCalc_Apply = True
+        Dim frmClosed As New frm_cbc_alphacalc
+        frmClosed.Show()
+        frmClosed.Close()
+        Assert.False(bAlphaCalc_Apply)
         ' From Extras the main window clears the flag first.
         bAlphaCalc_Apply = False
         Dim frmExtras As New frm_cbc_alphacalc
