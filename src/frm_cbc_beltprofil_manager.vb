@@ -82,7 +82,7 @@ Partial Public Class frm_cbc_beltprofil_manager
         ' Cleared after loading, so whatever the load itself sets, the form opens as unchanged.
         bBeltData_Changed = False
 
-        Dim foo As New TabStopSorter(Me, Nothing)
+        Dim oTabStopSorter As New TabStopSorter(Me, Nothing)
 
     End Sub
 

@@ -696,7 +696,7 @@ Partial Public Class frm_cbc_cargo
                 Panel_BM_b_SideWalls.Visible = False
         End Select
         ' Built after all visibility and Top changes. The instance itself is not kept.
-        Dim x As New TabStopSorter(Me, Nothing)
+        Dim oTabStopSorter As New TabStopSorter(Me, Nothing)
 
         Info_GFX_Manager()
 

@@ -39,6 +39,6 @@ Partial Public Class frm_cbc_editor_beltdata
         bBeltData_Changed = False 'Grade in dem Moment geholt. Also nicht verändert 
 
         'Tabstops neu Sortieren
-        Dim neu As New TabStopSorter(Me, Nothing) 'Hier wird dann der Konstruktor aufgerufen.
+        Dim oTabStopSorter As New TabStopSorter(Me, Nothing) 'Hier wird dann der Konstruktor aufgerufen.
     End Sub
 End Class

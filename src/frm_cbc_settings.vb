@@ -32,7 +32,7 @@ Public Class frm_cbc_settings
         End With
         Language_Set()
 
-        Dim mN As New TabStopSorter(Me, Nothing)
+        Dim oTabStopSorter As New TabStopSorter(Me, Nothing)
 
     End Sub
 
