@@ -269,7 +269,7 @@ Partial Public Class frm_cbc_main
         ' Releasing the mouse capture first and then sending WM_NCLBUTTONDOWN with hit-test code 2
         ' (HTCAPTION) makes Windows run its own move loop, as if the title bar had been pressed.
         ' Without the release, the panel would keep the capture and the move would not start.
-        SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, 2, 0)
+        SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, HTCAPTION, 0)
     End Sub
 
     Private Sub Panel_Top_MouseMove(sender As Object, e As MouseEventArgs) Handles Panel_Top.MouseMove
@@ -282,7 +282,7 @@ Partial Public Class frm_cbc_main
         'move form
         If Me.WindowState = FormWindowState.Maximized Then Exit Sub
         ReleaseCapture()
-        SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, 2, 0)
+        SendMessage(Me.Handle.ToInt32, WM_NCLBUTTONDOWN, HTCAPTION, 0)
     End Sub
 
     Private Sub Label_Top_MouseMove(sender As Object, e As MouseEventArgs) Handles Label_Top.MouseMove
