@@ -365,17 +365,17 @@ Partial Public Class frm_cbc_belt
         ' exactly these two expressions. Any other color matches neither case, so the counter
         ' never drops and the timer keeps running.
         Select Case Button_BeltSelect.BackColor
-            Case Color.FromArgb(CType(CType(158, Byte), Integer), CType(CType(158, Byte), Integer), CType(CType(158, Byte), Integer))
+            Case Color.FromArgb(158, 158, 158)
                 Button_BeltSelect.BackColor = Color.White
                 iBelt_TimeCounter -= 1
             Case Color.White
-                Button_BeltSelect.BackColor = Color.FromArgb(CType(CType(158, Byte), Integer), CType(CType(158, Byte), Integer), CType(CType(158, Byte), Integer))
+                Button_BeltSelect.BackColor = Color.FromArgb(158, 158, 158)
                 iBelt_TimeCounter -= 1
         End Select
         If iBelt_TimeCounter <= 0 Then
             Timer1.Enabled = False
             ' This ends on grey whichever phase the last tick left.
-            Button_BeltSelect.BackColor = Color.FromArgb(CType(CType(158, Byte), Integer), CType(CType(158, Byte), Integer), CType(CType(158, Byte), Integer))
+            Button_BeltSelect.BackColor = Color.FromArgb(158, 158, 158)
         End If
     End Sub
 

@@ -59,7 +59,7 @@ Partial Public Class frm_cbc_main
             Case 4
                 ' Hovering the link cell also darkens the matching advice cell.
                 DGV_Advice.Rows(e.RowIndex).Cells(4).Style.BackColor = System.Drawing.Color.Gainsboro
-                DGV_Advice.Rows(e.RowIndex).Cells("Advice").Style.BackColor = System.Drawing.Color.FromArgb(CType(CType(158, Byte), Integer), CType(CType(158, Byte), Integer), CType(CType(158, Byte), Integer))
+                DGV_Advice.Rows(e.RowIndex).Cells("Advice").Style.BackColor = System.Drawing.Color.FromArgb(158, 158, 158)
                 DGV_Advice.Rows(e.RowIndex).Cells("Advice").Style.ForeColor = System.Drawing.Color.Black
 
             Case Else
