@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 5, project files: the Project tab's jobs through the main window's handlers. The file
+''' Project files: the Project tab's jobs through the main window's handlers. The file
 ''' dialogs and message boxes are modal, so a test runs the code that follows a dialog with the
 ''' name it would return, and stays on the paths without a message box.
 ''' </summary>
