@@ -91,6 +91,16 @@ Partial Public Class frm_cbc_cargo
     Private Sub Show_GFX_GC()
         If bCargo_Start Then Exit Sub
 
+        Dim lng_gx_page As Decimal
+        ' Row length in belt units: three items and the two gaps between them, matching the right,
+        ' center and left items drawn below. Example: l=1200, gx=300 gives 4200.
+        lng_gx_page = ((3 * dCargoCalc_GC_l) + (2 * dCargoCalc_GC_gx))
+        ' A zero row length would make the scale a division by zero. Nothing is drawn, and
+        ' PictureBox1 keeps its previous image.
+        If lng_gx_page = 0 Then
+            Exit Sub
+        End If
+
         Dim myBitmap As New System.Drawing.Bitmap(PictureBox1.Width, PictureBox1.Height, PixelFormat.Format32bppArgb)
         Dim Bearbeitungsflaeche As Graphics = Graphics.FromImage(myBitmap)
         Bearbeitungsflaeche.Clear(Color.FromArgb(254, 249, 241))
@@ -111,7 +121,6 @@ Partial Public Class frm_cbc_cargo
         Dim lng_dx, lng_dy, lng_l, lng_w As Integer
         Dim rec_y_start As Integer
         Dim rec_y As Integer
-        Dim lng_gx_page As Decimal
         myAlphaPen.DashStyle = Drawing.Drawing2D.DashStyle.DashDot
 
 
@@ -136,25 +145,8 @@ Partial Public Class frm_cbc_cargo
         'Ladder
         ladder_height = (lines_color_inner_right - lines_color_inner_left)
         ladder_step = (lines_color_outer_right - lines_color_outer_left)
-        ' Row length in belt units: three items and the two gaps between them, matching the right,
-        ' center and left items drawn below. Example: l=1200, gx=300 gives 4200.
-        lng_gx_page = ((3 * dCargoCalc_GC_l) + (2 * dCargoCalc_GC_gx))
         lines_height = lines_color_inner_right - lines_color_inner_left
         lines_width = lines_color_outer_right - lines_color_outer_left
-
-
-        ' A zero row length would make the scale a division by zero. Nothing is drawn, and
-        ' PictureBox1 keeps its previous image.
-        If lng_gx_page = 0 Then
-            arrow_right.Dispose()
-            myAlphaPen.Dispose()
-            myArrowPen.Dispose()
-            myBoldPen.Dispose()
-            myPen.Dispose()
-            Bearbeitungsflaeche.Dispose()
-            myBitmap.Dispose()
-            Exit Sub
-        End If
 
         Dim multifaktor As Decimal = 1
 
