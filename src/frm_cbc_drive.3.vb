@@ -185,9 +185,6 @@ Partial Public Class frm_cbc_drive
         ' Twice the frequency, so 50 Hz gives 100 %, matching max = 2 × nominal at 100 Hz.
         dDrive_Percentage = dDrive_Frequency * 2
 
-        ' Recomputed now that dDrive_i matches the current teeth or 1.
-        dDrive_nMot_erf = dDrive_nAT_erf * dDrive_i
-
         dDrive_nAT = dDrive_nMot / dDrive_i
         dDrive_v = dDrive_nAT * Math.PI * dDrive_dAT / 1000 / 60
         '--------------------------------------------------------------------------------------------------------------
