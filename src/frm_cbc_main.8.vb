@@ -74,14 +74,15 @@ Partial Public Class frm_cbc_main
 
         ' Umfangskräfte
 
+        ' The sag formulas below also read the belt mass per metre.
+        If dCBC_BeltLength > 0 Then
+            dCBC_Main_Belt_kg_pro_m = dCBC_Belt_mG / (dCBC_BeltLength / 1000)
+        Else
+            dCBC_Main_Belt_kg_pro_m = 0
+        End If
+
         Select Case iCBC_CargoTyp
             Case 1
-                If dCBC_BeltLength > 0 Then
-                    dCBC_Main_Belt_kg_pro_m = dCBC_Belt_mG / (dCBC_BeltLength / 1000)
-                Else
-                    dCBC_Main_Belt_kg_pro_m = 0
-                End If
-
                 ' Half the belt mass is counted on the carrying run and half on the return run.
                 ' ST_proz is used as a fraction, with 1 - ST_proz applied to the roller part.
                 dCBC_Main_FU_OT_ST = dCBC_Belt_myT * 9.81D * (dCBC_Main_mCargo_kg + dCBC_Belt_mG / 2) * dCBC_Design_ST_proz
@@ -97,13 +98,6 @@ Partial Public Class frm_cbc_main
                 dCBC_Main_FU = dCBC_Main_FU_OT_ST + dCBC_Main_FU_OT_R + dCBC_Main_FU_UT + dCBC_Main_FU_Alpha
 
             Case 2
-                If dCBC_BeltLength > 0 Then
-                    ' This is assigned for cargo types 1 and 2. The sag formulas below also read it.
-                    dCBC_Main_Belt_kg_pro_m = dCBC_Belt_mG / (dCBC_BeltLength / 1000)
-                Else
-                    dCBC_Main_Belt_kg_pro_m = 0
-                End If
-
                 dCBC_Main_FU_OT_ST = dCBC_Belt_myT * 9.81D * (dCBC_Main_mCargo_kg + dCBC_Belt_mG / 2) * dCBC_Design_ST_proz
                 If bCBC_Design_Reversing Then
                     dCBC_Main_FU_Alpha = 9.81D * dCBC_Main_mCargo_kg * Math.Sin(Math.Abs(dCBC_Design_Alpha_max) * Math.PI / 180)
